@@ -1,0 +1,51 @@
+Partial Class frmMainScrn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents hsABALH As System.Windows.Forms.HScrollBar
+    Friend WithEvents gbAALBE As System.Windows.Forms.GroupBox
+    Friend WithEvents gbADEVL1 As System.Windows.Forms.GroupBox
+    Friend WithEvents hsADEVL1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents ADEVL1 As System.Windows.Forms.Label
+    Friend WithEvents rtbADEVL1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbABALL1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblABALL1 As System.Windows.Forms.Label
+    Friend WithEvents hsABALL1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents rtbABALL1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents rbCustomBal As System.Windows.Forms.RadioButton
+    Friend WithEvents gbCustomDEV As System.Windows.Forms.GroupBox
+    Friend WithEvents hsCustDev As System.Windows.Forms.HScrollBar
+    Friend WithEvents rtbDev As System.Windows.Forms.RichTextBox
+    Friend WithEvents rbAutoBalU1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAutoBalL1 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbAutoDevL1 As System.Windows.Forms.RadioButton
+    Friend WithEvents gbCustomBal As System.Windows.Forms.GroupBox
+    Friend WithEvents hsCustBal As System.Windows.Forms.HScrollBar
+    Friend WithEvents rtbMODBAL As System.Windows.Forms.RichTextBox
+    Friend WithEvents pnlCD_Cal As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents btCD_CAL_HI As System.Windows.Forms.Button
+    Friend WithEvents btCD_CAL_LOW As System.Windows.Forms.Button
+    Friend WithEvents lblCD_CAL_HI As System.Windows.Forms.Label
+    Friend WithEvents lblCD_CAL_LOW As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents rtbSQon As System.Windows.Forms.RichTextBox
+    Friend WithEvents rtbSQoff As System.Windows.Forms.RichTextBox
+    Friend WithEvents pnlMisc As System.Windows.Forms.Panel
+    Friend WithEvents rbIF_Trim As System.Windows.Forms.RadioButton
+    Friend WithEvents gbCDW_Lvl As System.Windows.Forms.GroupBox
+    Friend WithEvents rtbMorseCodeTrim As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnSettingCWIDAmplitude1 As System.Windows.Forms.Button
+    Friend WithEvents hsMorseCodeTrim As System.Windows.Forms.HScrollBar
+    Friend WithEvents rbCWID_Lvl As System.Windows.Forms.RadioButton
+    Friend WithEvents gbRXOffset As System.Windows.Forms.GroupBox
+    Friend WithEvents hsIFtrim As System.Windows.Forms.HScrollBar
+    Friend WithEvents rtbIF_trim As System.Windows.Forms.RichTextBox
+    Public WithEvents lblRXFreqTrim As System.Windows.Forms.Label
+    Friend WithEvents gbModemProtocol2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbNXDN_Prot As System.Windows.Forms.RadioButton
+    Friend WithEvents rbSINE_GEN As System.Windows.Forms.RadioButton
+    Friend WithEvents rbNXDN1031HzMode As System.Windows.Forms.RadioButton
+    Friend WithEvents rbNXDN As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmMainScrn
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tsmPrintPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents lblComStatus As System.Windows.Forms.Label
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Public WithEvents FrameStatus As System.Windows.Forms.GroupBox
+    Friend WithEvents lblStatusBar As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar As System.Windows.Forms.ProgressBar
+    Public WithEvents LabelStatus As System.Windows.Forms.Label
+    Friend WithEvents btnReceive As System.Windows.Forms.Button
+    Friend WithEvents btnSaveAlignment As System.Windows.Forms.Button
+    Friend WithEvents tsmUpgradeFirmware As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnReadRadio As System.Windows.Forms.Button
+    Friend WithEvents rtbTerm As System.Windows.Forms.RichTextBox
+    Friend WithEvents btnTransmit As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents PageSetupDialog2 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents tsmPageSetup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmChangePassword As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlpButtonsMain As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents flpMain As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents pnlTerminal As System.Windows.Forms.Panel
+    Friend WithEvents LoadDefaltsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tcMain As System.Windows.Forms.TabControl
+    Friend WithEvents tpFrequency As System.Windows.Forms.TabPage
+    Friend WithEvents lbllSerialNumber As System.Windows.Forms.Label
+    Friend WithEvents pnlNXDN_Add_Filters As System.Windows.Forms.Panel
+    Friend WithEvents lblMain_Filter As System.Windows.Forms.Label
+    Friend WithEvents tlpMain_Filter As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents cmbTX_RAN_9 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTX_RAN_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRX_RAN_9 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRX_RAN_8 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTX_RAN_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRX_RAN_7 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTX_RAN_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRX_RAN_6 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTX_RAN_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRX_RAN_5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTX_RAN_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRX_RAN_4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbTX_RAN_3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRX_RAN_3 As System.Windows.Forms.ComboBox
+End Class
