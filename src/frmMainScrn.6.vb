@@ -198,7 +198,7 @@ Partial Friend Class frmMainScrn
 
         '----------------------- Microsoft Standard String Versions for output ------------------------
         'TxFreq
-        rtbTxFreq.Text = Left(RadioData.FreqInfo.TXFreq, 3) & "." & Right(RadioData.FreqInfo.TXFreq, 6)
+        rtbTxFreq.Text = Strings.Left(RadioData.FreqInfo.TXFreq, 3) & "." & Strings.Right(RadioData.FreqInfo.TXFreq, 6)
         rtbTxFreq.SelectionAlignment = HorizontalAlignment.Center
         lblSUM_TxFreq.Text = rtbTxFreq.Text
 
@@ -213,7 +213,7 @@ Partial Friend Class frmMainScrn
         lblTXFrequency.Text = lblTXFrequency.AccessibleDescription & rtbTxFreq.Text & " MHz"
 
         'Rxfreq
-        rtbRxFreq.Text = Left(RadioData.FreqInfo.RXFreq, 3) & "." & Right(RadioData.FreqInfo.RXFreq, 6)
+        rtbRxFreq.Text = Strings.Left(RadioData.FreqInfo.RXFreq, 3) & "." & Strings.Right(RadioData.FreqInfo.RXFreq, 6)
         rtbRxFreq.SelectionAlignment = HorizontalAlignment.Center
         lblSUM_RxFreq.Text = rtbRxFreq.Text
 
