@@ -493,7 +493,7 @@ lblconfig:
         'Repeater Name
         Dim mstr3 As String = ""
         For i = 100 To 105
-            mstr3 = mstr3 & Chr(inbuffer(i))
+            mstr3 = mstr3 & Chr(inbuf(i))
         Next
         ' Six zero bytes are treated like six 0xFF bytes, and either means no password is set.
         ' RadioDataToOutbuf writes six 0xFF bytes back when StoredPW is empty.

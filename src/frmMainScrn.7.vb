@@ -59,7 +59,7 @@ rtbPwrTblPot.KeyPress, rtbLowPwrTblPot.KeyPress, rtbRXFreqTrim1.KeyPress, rtbTXF
                 End Select
                 Me.Cursor = Cursors.Default
 
-            Case "rtbTXFreqTrim1", "rtbRXFreqTrim1", "rtbIF_trim"
+            Case "rtbTXFreqTrim", "rtbRXFreqTrim1", "rtbIF_trim"
 
                 Select Case (e.KeyChar)
                     Case " "
@@ -155,7 +155,7 @@ rtbPwrTblPot.KeyPress, rtbLowPwrTblPot.KeyPress, rtbRXFreqTrim1.KeyPress, rtbTXF
             Case "rtbTxFreq", "rtbRxFreq"
                 Key = Asc(e.KeyChar)
                 ' EnterFreq may rewrite Key, and the rewritten code replaces the typed character.
-                Call EnterFreq(Key, CShort(-1), sender)
+                Call EnterFreq(Key, CShort(IIf(sender.Name = "rtbTxFreq", -1, 0)), sender)
                 e.KeyChar = Chr(Key)
                 ' A code of 0, and minus (45) or plus (43) even after EnterFreq, is suppressed, so
                 ' frequencies never take a sign.

@@ -28,7 +28,7 @@ Partial Friend Class frmMainScrn
 					sender.Text = bTemp.ToString
 					OldValue = sender.text
 					RadioData.FeaturesAndOptions.MorseCodeTrim = bTemp
-					hsIFtrim.Value = Val(sender.Text)
+					hsMorseCodeTrim.Value = Val(sender.Text)
 					sCmd = "*18" & formattedHexint(RadioData.FeaturesAndOptions.MorseCodeTrim, 2)
 					Comm.SendCommandToRadio(sCmd, 12, Echo)
 				Else
