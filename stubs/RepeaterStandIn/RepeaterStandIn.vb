@@ -453,6 +453,6 @@ Module RepeaterStandIn
             "image=" & ToHex(image), "aux=" & ToHex(aux), "usage=" & UsageText(1, 20),
             "boot=" & If(boot, "1", "0"), "revision=" & revision,
             "firmware=" & Join(firmware.ToArray(), ";"), "firmwarevalid=" & If(firmwareValid, "1", "0"),
-            "firmwarecrc=" & Hex(firmwareCrc), "voice=" & Join(voice.ToArray(), ";")})
+            "firmwarecrc=" & Hex(firmwareCrc), "voice=" & Join(voice.ToArray(), ";"), "live=" & StateText()})
     End Sub
 End Module
