@@ -23,11 +23,14 @@ Public Class ReadTests
     Sub ReadWithTheRepeaterStoppedSaysItIsNotDetected()
         Ui.Run(Sub()
                    Dim form = Ui.MainForm()
+                   form.SerialPort1.Close()
                    Repeater.Stop()
                    Try
                        Assert.Contains("No Repeater!: Repeater is not detected!", Ui.Dialogs(Sub() form.btnReadRadio.PerformClick()))
                    Finally
                        Repeater.Start(False)
+                       form.StartThread()
+                       Ui.WaitFor(Function() form.lblComStatus.Text = "Connected")
                    End Try
                End Sub)
     End Sub

@@ -52,6 +52,37 @@ Module Ui
         Return form
     End Function
 
+    ''' <summary>
+    ''' The main form after a read of the repeater, which enables editing and alignment.
+    ''' </summary>
+    Function ReadForm() As frmMainScrn
+        Dim form = MainForm()
+        If Not form.tcMain.Visible Then Dialogs(Sub() form.btnReadRadio.PerformClick())
+        Return form
+    End Function
+
+    ''' <summary>
+    ''' Raises a control's event as the user would, through its protected On... method.
+    ''' </summary>
+    Sub Raise(ByVal target As Control, ByVal name As String, ByVal args As EventArgs)
+        target.GetType().GetMethod("On" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    ''' <summary>
+    ''' Enters a box and types into it, over its text when replace is set; a key that no handler
+    ''' takes goes into the box.
+    ''' </summary>
+    Sub Type(ByVal box As RichTextBox, ByVal keys As String, Optional ByVal replace As Boolean = False)
+        Raise(box, "Enter", EventArgs.Empty)
+        If replace Then box.Text = ""
+        box.SelectionStart = box.TextLength
+        For Each key As Char In keys
+            Dim press As New KeyPressEventArgs(key)
+            Raise(box, "KeyPress", press)
+            If Not press.Handled And press.KeyChar <> vbNullChar And press.KeyChar <> ChrW(27) Then box.SelectedText = press.KeyChar
+        Next
+    End Sub
+
     Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10)
         Dim until As Date = Now.AddSeconds(seconds)
         While Not condition() And Now < until
@@ -98,9 +129,9 @@ Module Ui
     ''' </summary>
     Function ChooseFile(ByVal path As String) As Action(Of Form)
         Return Sub(open As Form)
-                   Dim box = Controls(open).First(Function(c) TypeOf c Is ComboBox AndAlso c.Name = "fileNameComboBox")
+                   Dim box = Controls(open).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First()
                    box.Text = path
-                   Dim accept = Controls(open).OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save" Or b.Text = "&Open" Or b.Text = "&Save")
+                   Dim accept = Controls(open).OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save")
                    accept.PerformClick()
                End Sub
     End Function

@@ -1,0 +1,40 @@
+Public Class FieldTests
+    <Fact>
+    Sub EnterKeepsAGoodValueAndPutsBackARejectedOne()
+        Ui.Run(Sub()
+                   Dim form = Ui.ReadForm()
+                   form.rtbGenUnitID.Text = "100"
+                   Ui.Type(form.rtbGenUnitID, "7" & vbCr)
+                   Assert.Equal("1007", form.rtbGenUnitID.Text)
+                   Assert.Equal("1007", form.lblSrcID.Text)
+                   Ui.Type(form.rtbGenUnitID, "70000" & vbCr, True)
+                   Assert.Equal("1007", form.rtbGenUnitID.Text)
+                   Ui.Type(form.rtbGenUnitID, "5" & ChrW(27))
+                   Assert.Equal("1007", form.rtbGenUnitID.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub FilterPairsFollowRepeatAllAndTheirChecksThroughSaveAndOpen()
+        Ui.Run(Sub()
+                   Dim form = Ui.ReadForm()
+                   form.cbRepeatAll.Checked = True
+                   Assert.False(form.tlpMain_Filter.Enabled)
+                   form.cbRepeatAll.Checked = False
+                   form.chkFilterPair_3.Checked = True
+                   Assert.True(form.tlpMain_Filter.Enabled And form.cmbRX_RAN_3.Enabled And form.cmbTX_RAN_3.Enabled)
+                   Assert.False(form.cmbRX_RAN_4.Enabled)
+                   Assert.True(RadioData.NXDNPrefs.FilterEn(3))
+
+                   Dim file = IO.Path.GetFullPath("pairs.rdf")
+                   IO.File.Delete(file)
+                   Ui.Dialogs(Sub() form.tsmSaveFile.PerformClick(), Ui.ChooseFile(file))
+                   form.chkFilterPair_3.Checked = False
+                   form.cbRepeatAll.Checked = True
+                   Ui.Dialogs(Sub() form.tsmOpenFile.PerformClick(), Ui.ChooseFile(file))
+                   Assert.False(form.cbRepeatAll.Checked)
+                   Assert.True(form.chkFilterPair_3.Checked And form.cmbRX_RAN_3.Enabled)
+                   Assert.False(form.lblSUM_RepeatAll.Visible Or form.chkFilterPair_4.Checked)
+               End Sub)
+    End Sub
+End Class
