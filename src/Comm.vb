@@ -23,9 +23,8 @@ Module Comm
             Exit Function
         End If
         If Not Globals.FileCancel Then
-            InBuftoRadioData(RadioData, inbuf)
+            RecallRadioData = InBuftoRadioData(RadioData, inbuf)
             RadioData.ReadOnlys.RMODEL = Globals.RadioType
-            RecallRadioData = True
         Else
             RecallRadioData = False
         End If

@@ -308,6 +308,7 @@ Partial Friend Class frmMainScrn
             tsmPrint.Enabled = True
             tsmPrintPreview.Enabled = True
         End If
+        reading = False
     End Sub
 
     Private Sub SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSaveFile.Click

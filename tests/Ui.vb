@@ -57,9 +57,12 @@ Module Ui
     ''' </summary>
     Function ReadForm() As frmMainScrn
         Dim form = MainForm()
-        If Not form.tcMain.Visible Then Dialogs(Sub() form.btnReadRadio.PerformClick())
+        If Not read Then Dialogs(Sub() form.btnReadRadio.PerformClick())
+        read = True
         Return form
     End Function
+
+    Private read As Boolean
 
     ''' <summary>
     ''' Raises a control's event as the user would, through its protected On... method.
@@ -125,14 +128,18 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Answers a file dialog with a file name, as typed into its name box and confirmed.
+    ''' Answers a file dialog with a file name, as typed into its name box and confirmed; closes any
+    ''' other dialog with OK.
     ''' </summary>
     Function ChooseFile(ByVal path As String) As Action(Of Form)
         Return Sub(open As Form)
-                   Dim box = Controls(open).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First()
+                   Dim box = Controls(open).Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).FirstOrDefault()
+                   If box Is Nothing Then
+                       open.DialogResult = DialogResult.OK
+                       Return
+                   End If
                    box.Text = path
-                   Dim accept = Controls(open).OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save")
-                   accept.PerformClick()
+                   Controls(open).OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save").PerformClick()
                End Sub
     End Function
 
@@ -172,7 +179,12 @@ Module Repeater
     ''' A line of the stand-in's state file, such as "image" or "voice".
     ''' </summary>
     Function State(ByVal key As String) As String
-        Dim line = IO.File.ReadAllLines("repeater.state").First(Function(l) l.StartsWith(key & "="))
+        Dim line As String = Nothing
+        Dim until As Date = Now.AddSeconds(5)
+        While line Is Nothing And Now < until
+            ' The stand-in may be writing the file just now.
+            line = IO.File.ReadAllLines("repeater.state").FirstOrDefault(Function(l) l.StartsWith(key & "="))
+        End While
         Return Mid(line, Len(key) + 2)
     End Function
 End Module

@@ -133,10 +133,12 @@ Module RepeaterStandIn
                     writeMode = True
                 End If
             Case "N"
-                ' A voice record for the AT25: its count field gives its length.
+                ' A voice record for the AT25: its count field gives its length, and a header record
+                ' starts a new message.
                 cmd &= c
                 Send(c & c)
                 If Len(cmd) >= 4 AndAlso Len(cmd) = 4 + 2 * CInt("&H" & Mid(cmd, 3, 2)) Then
+                    If Mid(cmd, 2, 1) = "0" Then voice.Clear()
                     voice.Add("S" & Mid(cmd, 2))
                     SaveState()
                     cmd = ""
@@ -254,18 +256,16 @@ Module RepeaterStandIn
             cmd &= c
             If Len(cmd) >= 4 AndAlso Len(cmd) = 4 + 2 * CInt("&H" & Mid(cmd, 3, 2)) Then
                 Dim good As Boolean = RecordChecksumOk(cmd)
-                Select Case Mid(cmd, 2, 1)
-                    Case "0"
-                        firmware.Clear()
-                        firmwareValid = False
-                        badRecord = Not good
-                    Case "7", "8", "9"
-                        firmwareValid = good And Not badRecord
-                        firmwareCrc = FirmwareCrc32()
-                    Case Else
-                        badRecord = badRecord Or Not good
-                End Select
-                If good Then firmware.Add(cmd)
+                If Mid(cmd, 2, 1) = "0" Then
+                    firmware.Clear()
+                    firmwareValid = False
+                    badRecord = False
+                End If
+                If good Then firmware.Add(cmd) Else badRecord = True
+                If InStr("789", Mid(cmd, 2, 1)) > 0 Then
+                    firmwareValid = Not badRecord
+                    firmwareCrc = FirmwareCrc32()
+                End If
                 cmd = ""
                 SaveState()
                 If Not good Then Return
