@@ -269,7 +269,7 @@ Partial Class frmMainScrn
         Me.btnRecallAux.Name = "btnRecallAux"
         Me.btnRecallAux.Size = New System.Drawing.Size(130, 36)
         Me.btnRecallAux.TabIndex = 5
-        Me.btnRecallAux.Text = "Restore Factory Tuning"
+        Me.btnRecallAux.Text = "Factory Tuning"
         Me.btnRecallAux.UseVisualStyleBackColor = True
         '
         'btnTuneHelp
@@ -563,9 +563,9 @@ Partial Class frmMainScrn
         Me.gbAAUBE.Controls.Add(Me.gbABALH1)
         Me.gbAAUBE.AccessibleDescription = "Upper Band Edge"
         Me.gbAAUBE.Enabled = False
-        Me.gbAAUBE.Location = New System.Drawing.Point(250, 5)
+        Me.gbAAUBE.Location = New System.Drawing.Point(270, 5)
         Me.gbAAUBE.Name = "gbAAUBE"
-        Me.gbAAUBE.Size = New System.Drawing.Size(335, 75)
+        Me.gbAAUBE.Size = New System.Drawing.Size(315, 88)
         Me.gbAAUBE.TabIndex = 2
         Me.gbAAUBE.TabStop = False
         Me.gbAAUBE.Text = "Upper Band Edge"
@@ -576,9 +576,9 @@ Partial Class frmMainScrn
         Me.gbADEVH1.Controls.Add(Me.hsADEVH1)
         Me.gbADEVH1.Controls.Add(Me.rtbADEVH1)
         Me.gbADEVH1.Enabled = False
-        Me.gbADEVH1.Location = New System.Drawing.Point(5, 15)
+        Me.gbADEVH1.Location = New System.Drawing.Point(5, 20)
         Me.gbADEVH1.Name = "gbADEVH1"
-        Me.gbADEVH1.Size = New System.Drawing.Size(160, 55)
+        Me.gbADEVH1.Size = New System.Drawing.Size(150, 62)
         Me.gbADEVH1.TabIndex = 3
         Me.gbADEVH1.TabStop = False
         Me.gbADEVH1.Text = "Deviation"
@@ -586,7 +586,7 @@ Partial Class frmMainScrn
         'lblADEVH1
         '
         Me.lblADEVH1.AutoSize = True
-        Me.lblADEVH1.Location = New System.Drawing.Point(6, 15)
+        Me.lblADEVH1.Location = New System.Drawing.Point(6, 18)
         Me.lblADEVH1.Name = "lblADEVH1"
         Me.lblADEVH1.Size = New System.Drawing.Size(35, 15)
         Me.lblADEVH1.TabIndex = 4
@@ -595,20 +595,20 @@ Partial Class frmMainScrn
         'hsADEVH1
         '
         Me.hsADEVH1.LargeChange = 1
-        Me.hsADEVH1.Location = New System.Drawing.Point(6, 32)
+        Me.hsADEVH1.Location = New System.Drawing.Point(6, 38)
         Me.hsADEVH1.Maximum = 255
         Me.hsADEVH1.Minimum = 0
         Me.hsADEVH1.Name = "hsADEVH1"
-        Me.hsADEVH1.Size = New System.Drawing.Size(95, 18)
+        Me.hsADEVH1.Size = New System.Drawing.Size(90, 18)
         Me.hsADEVH1.TabIndex = 5
         '
         'rtbADEVH1
         '
         Me.rtbADEVH1.AccessibleName = "rtbADEVH1"
-        Me.rtbADEVH1.Location = New System.Drawing.Point(106, 29)
+        Me.rtbADEVH1.Location = New System.Drawing.Point(100, 35)
         Me.rtbADEVH1.MaxLength = 3
         Me.rtbADEVH1.Name = "rtbADEVH1"
-        Me.rtbADEVH1.Size = New System.Drawing.Size(48, 21)
+        Me.rtbADEVH1.Size = New System.Drawing.Size(45, 21)
         Me.rtbADEVH1.TabIndex = 6
         Me.rtbADEVH1.Tag = "I|0|255|"
         Me.rtbADEVH1.Text = ""
@@ -619,9 +619,9 @@ Partial Class frmMainScrn
         Me.gbABALH1.Controls.Add(Me.lblABALH1)
         Me.gbABALH1.Controls.Add(Me.hsABALH)
         Me.gbABALH1.Enabled = False
-        Me.gbABALH1.Location = New System.Drawing.Point(170, 15)
+        Me.gbABALH1.Location = New System.Drawing.Point(160, 20)
         Me.gbABALH1.Name = "gbABALH1"
-        Me.gbABALH1.Size = New System.Drawing.Size(160, 55)
+        Me.gbABALH1.Size = New System.Drawing.Size(150, 62)
         Me.gbABALH1.TabIndex = 7
         Me.gbABALH1.TabStop = False
         Me.gbABALH1.Text = "Balance"
@@ -629,10 +629,10 @@ Partial Class frmMainScrn
         'rtbABALH
         '
         Me.rtbABALH.AccessibleName = "rtbABALH"
-        Me.rtbABALH.Location = New System.Drawing.Point(106, 29)
+        Me.rtbABALH.Location = New System.Drawing.Point(100, 35)
         Me.rtbABALH.MaxLength = 3
         Me.rtbABALH.Name = "rtbABALH"
-        Me.rtbABALH.Size = New System.Drawing.Size(48, 21)
+        Me.rtbABALH.Size = New System.Drawing.Size(45, 21)
         Me.rtbABALH.TabIndex = 8
         Me.rtbABALH.Tag = "I|0|255|"
         Me.rtbABALH.Text = ""
@@ -640,7 +640,7 @@ Partial Class frmMainScrn
         'lblABALH1
         '
         Me.lblABALH1.AutoSize = True
-        Me.lblABALH1.Location = New System.Drawing.Point(6, 15)
+        Me.lblABALH1.Location = New System.Drawing.Point(6, 18)
         Me.lblABALH1.Name = "lblABALH1"
         Me.lblABALH1.Size = New System.Drawing.Size(35, 15)
         Me.lblABALH1.TabIndex = 9
@@ -649,11 +649,11 @@ Partial Class frmMainScrn
         'hsABALH
         '
         Me.hsABALH.LargeChange = 1
-        Me.hsABALH.Location = New System.Drawing.Point(6, 32)
+        Me.hsABALH.Location = New System.Drawing.Point(6, 38)
         Me.hsABALH.Maximum = 255
         Me.hsABALH.Minimum = 0
         Me.hsABALH.Name = "hsABALH"
-        Me.hsABALH.Size = New System.Drawing.Size(95, 18)
+        Me.hsABALH.Size = New System.Drawing.Size(90, 18)
         Me.hsABALH.TabIndex = 10
         '
         'gbAALBE
@@ -662,9 +662,9 @@ Partial Class frmMainScrn
         Me.gbAALBE.Controls.Add(Me.gbABALL1)
         Me.gbAALBE.AccessibleDescription = "Lower Band Edge"
         Me.gbAALBE.Enabled = False
-        Me.gbAALBE.Location = New System.Drawing.Point(250, 85)
+        Me.gbAALBE.Location = New System.Drawing.Point(270, 98)
         Me.gbAALBE.Name = "gbAALBE"
-        Me.gbAALBE.Size = New System.Drawing.Size(335, 75)
+        Me.gbAALBE.Size = New System.Drawing.Size(315, 88)
         Me.gbAALBE.TabIndex = 11
         Me.gbAALBE.TabStop = False
         Me.gbAALBE.Text = "Lower Band Edge"
@@ -675,9 +675,9 @@ Partial Class frmMainScrn
         Me.gbADEVL1.Controls.Add(Me.ADEVL1)
         Me.gbADEVL1.Controls.Add(Me.rtbADEVL1)
         Me.gbADEVL1.Enabled = False
-        Me.gbADEVL1.Location = New System.Drawing.Point(5, 15)
+        Me.gbADEVL1.Location = New System.Drawing.Point(5, 20)
         Me.gbADEVL1.Name = "gbADEVL1"
-        Me.gbADEVL1.Size = New System.Drawing.Size(160, 55)
+        Me.gbADEVL1.Size = New System.Drawing.Size(150, 62)
         Me.gbADEVL1.TabIndex = 12
         Me.gbADEVL1.TabStop = False
         Me.gbADEVL1.Text = "Deviation"
@@ -685,17 +685,17 @@ Partial Class frmMainScrn
         'hsADEVL1
         '
         Me.hsADEVL1.LargeChange = 1
-        Me.hsADEVL1.Location = New System.Drawing.Point(6, 32)
+        Me.hsADEVL1.Location = New System.Drawing.Point(6, 38)
         Me.hsADEVL1.Maximum = 255
         Me.hsADEVL1.Minimum = 0
         Me.hsADEVL1.Name = "hsADEVL1"
-        Me.hsADEVL1.Size = New System.Drawing.Size(95, 18)
+        Me.hsADEVL1.Size = New System.Drawing.Size(90, 18)
         Me.hsADEVL1.TabIndex = 13
         '
         'ADEVL1
         '
         Me.ADEVL1.AutoSize = True
-        Me.ADEVL1.Location = New System.Drawing.Point(6, 15)
+        Me.ADEVL1.Location = New System.Drawing.Point(6, 18)
         Me.ADEVL1.Name = "ADEVL1"
         Me.ADEVL1.Size = New System.Drawing.Size(35, 15)
         Me.ADEVL1.TabIndex = 14
@@ -704,10 +704,10 @@ Partial Class frmMainScrn
         'rtbADEVL1
         '
         Me.rtbADEVL1.AccessibleName = "rtbADEVL1"
-        Me.rtbADEVL1.Location = New System.Drawing.Point(106, 29)
+        Me.rtbADEVL1.Location = New System.Drawing.Point(100, 35)
         Me.rtbADEVL1.MaxLength = 3
         Me.rtbADEVL1.Name = "rtbADEVL1"
-        Me.rtbADEVL1.Size = New System.Drawing.Size(48, 21)
+        Me.rtbADEVL1.Size = New System.Drawing.Size(45, 21)
         Me.rtbADEVL1.TabIndex = 15
         Me.rtbADEVL1.Tag = "I|0|255|"
         Me.rtbADEVL1.Text = ""
@@ -718,9 +718,9 @@ Partial Class frmMainScrn
         Me.gbABALL1.Controls.Add(Me.hsABALL1)
         Me.gbABALL1.Controls.Add(Me.rtbABALL1)
         Me.gbABALL1.Enabled = False
-        Me.gbABALL1.Location = New System.Drawing.Point(170, 15)
+        Me.gbABALL1.Location = New System.Drawing.Point(160, 20)
         Me.gbABALL1.Name = "gbABALL1"
-        Me.gbABALL1.Size = New System.Drawing.Size(160, 55)
+        Me.gbABALL1.Size = New System.Drawing.Size(150, 62)
         Me.gbABALL1.TabIndex = 16
         Me.gbABALL1.TabStop = False
         Me.gbABALL1.Text = "Balance"
@@ -728,7 +728,7 @@ Partial Class frmMainScrn
         'lblABALL1
         '
         Me.lblABALL1.AutoSize = True
-        Me.lblABALL1.Location = New System.Drawing.Point(6, 15)
+        Me.lblABALL1.Location = New System.Drawing.Point(6, 18)
         Me.lblABALL1.Name = "lblABALL1"
         Me.lblABALL1.Size = New System.Drawing.Size(35, 15)
         Me.lblABALL1.TabIndex = 17
@@ -737,20 +737,20 @@ Partial Class frmMainScrn
         'hsABALL1
         '
         Me.hsABALL1.LargeChange = 1
-        Me.hsABALL1.Location = New System.Drawing.Point(6, 32)
+        Me.hsABALL1.Location = New System.Drawing.Point(6, 38)
         Me.hsABALL1.Maximum = 255
         Me.hsABALL1.Minimum = 0
         Me.hsABALL1.Name = "hsABALL1"
-        Me.hsABALL1.Size = New System.Drawing.Size(95, 18)
+        Me.hsABALL1.Size = New System.Drawing.Size(90, 18)
         Me.hsABALL1.TabIndex = 18
         '
         'rtbABALL1
         '
         Me.rtbABALL1.AccessibleName = "rtbABALL1"
-        Me.rtbABALL1.Location = New System.Drawing.Point(106, 29)
+        Me.rtbABALL1.Location = New System.Drawing.Point(100, 35)
         Me.rtbABALL1.MaxLength = 3
         Me.rtbABALL1.Name = "rtbABALL1"
-        Me.rtbABALL1.Size = New System.Drawing.Size(48, 21)
+        Me.rtbABALL1.Size = New System.Drawing.Size(45, 21)
         Me.rtbABALL1.TabIndex = 19
         Me.rtbABALL1.Tag = "I|0|255|"
         Me.rtbABALL1.Text = ""
@@ -771,9 +771,9 @@ Partial Class frmMainScrn
         Me.gbCustomDEV.Controls.Add(Me.hsCustDev)
         Me.gbCustomDEV.Controls.Add(Me.rtbDev)
         Me.gbCustomDEV.Enabled = False
-        Me.gbCustomDEV.Location = New System.Drawing.Point(250, 245)
+        Me.gbCustomDEV.Location = New System.Drawing.Point(270, 253)
         Me.gbCustomDEV.Name = "gbCustomDEV"
-        Me.gbCustomDEV.Size = New System.Drawing.Size(335, 55)
+        Me.gbCustomDEV.Size = New System.Drawing.Size(315, 55)
         Me.gbCustomDEV.TabIndex = 21
         Me.gbCustomDEV.TabStop = False
         Me.gbCustomDEV.Text = "Deviation Alignment"
@@ -785,13 +785,13 @@ Partial Class frmMainScrn
         Me.hsCustDev.Maximum = 255
         Me.hsCustDev.Minimum = 0
         Me.hsCustDev.Name = "hsCustDev"
-        Me.hsCustDev.Size = New System.Drawing.Size(250, 18)
+        Me.hsCustDev.Size = New System.Drawing.Size(230, 18)
         Me.hsCustDev.TabIndex = 22
         '
         'rtbDev
         '
         Me.rtbDev.AccessibleName = "rtbDev"
-        Me.rtbDev.Location = New System.Drawing.Point(270, 19)
+        Me.rtbDev.Location = New System.Drawing.Point(250, 19)
         Me.rtbDev.MaxLength = 3
         Me.rtbDev.Name = "rtbDev"
         Me.rtbDev.Size = New System.Drawing.Size(55, 21)
@@ -837,9 +837,9 @@ Partial Class frmMainScrn
         Me.gbCustomBal.Controls.Add(Me.hsCustBal)
         Me.gbCustomBal.Controls.Add(Me.rtbMODBAL)
         Me.gbCustomBal.Enabled = False
-        Me.gbCustomBal.Location = New System.Drawing.Point(250, 185)
+        Me.gbCustomBal.Location = New System.Drawing.Point(270, 193)
         Me.gbCustomBal.Name = "gbCustomBal"
-        Me.gbCustomBal.Size = New System.Drawing.Size(335, 55)
+        Me.gbCustomBal.Size = New System.Drawing.Size(315, 55)
         Me.gbCustomBal.TabIndex = 27
         Me.gbCustomBal.TabStop = False
         Me.gbCustomBal.Text = "Balance Alignment"
@@ -851,13 +851,13 @@ Partial Class frmMainScrn
         Me.hsCustBal.Maximum = 255
         Me.hsCustBal.Minimum = 0
         Me.hsCustBal.Name = "hsCustBal"
-        Me.hsCustBal.Size = New System.Drawing.Size(250, 18)
+        Me.hsCustBal.Size = New System.Drawing.Size(230, 18)
         Me.hsCustBal.TabIndex = 28
         '
         'rtbMODBAL
         '
         Me.rtbMODBAL.AccessibleName = "rtbMODBAL"
-        Me.rtbMODBAL.Location = New System.Drawing.Point(270, 19)
+        Me.rtbMODBAL.Location = New System.Drawing.Point(250, 19)
         Me.rtbMODBAL.MaxLength = 3
         Me.rtbMODBAL.Name = "rtbMODBAL"
         Me.rtbMODBAL.Size = New System.Drawing.Size(55, 21)
@@ -911,18 +911,18 @@ Partial Class frmMainScrn
         Me.lblCD_CAL_HI.AutoSize = True
         Me.lblCD_CAL_HI.Location = New System.Drawing.Point(140, 26)
         Me.lblCD_CAL_HI.Name = "lblCD_CAL_HI"
-        Me.lblCD_CAL_HI.Size = New System.Drawing.Size(504, 15)
+        Me.lblCD_CAL_HI.Size = New System.Drawing.Size(203, 15)
         Me.lblCD_CAL_HI.TabIndex = 3
-        Me.lblCD_CAL_HI.Text = "Set the generator to this level and press to calibrate Carrier Detect On"
+        Me.lblCD_CAL_HI.Text = "Carrier Detect On calibration"
         '
         'lblCD_CAL_LOW
         '
         Me.lblCD_CAL_LOW.AutoSize = True
         Me.lblCD_CAL_LOW.Location = New System.Drawing.Point(140, 60)
         Me.lblCD_CAL_LOW.Name = "lblCD_CAL_LOW"
-        Me.lblCD_CAL_LOW.Size = New System.Drawing.Size(511, 15)
+        Me.lblCD_CAL_LOW.Size = New System.Drawing.Size(210, 15)
         Me.lblCD_CAL_LOW.TabIndex = 4
-        Me.lblCD_CAL_LOW.Text = "Set the generator to this level and press to calibrate Carrier Detect Off"
+        Me.lblCD_CAL_LOW.Text = "Carrier Detect Off calibration"
         '
         'GroupBox6
         '
