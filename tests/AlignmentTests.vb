@@ -16,6 +16,16 @@ Public Class AlignmentTests
                    form.rbAutoDevU1.Checked = True
                    Assert.Contains("CHANNEL=5 PATTERN=5", Repeater.State("live"))
 
+                   form.btnFrequency.PerformClick()
+                   form.rbHighPower.Checked = True
+                   Ui.Raise(form.hsPwrTblPot, "Scroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 60, 70))
+                   Assert.Contains("POWER=70", Repeater.State("live"))
+                   Assert.Equal("70", form.lblSUM_TxPower.Text)
+
+                   form.btnCD_Cal.PerformClick()
+                   form.btCD_CAL_HI.PerformClick()
+                   Assert.Equal(CStr(4095 - 3 * 1100), form.lblHiCal.Text)
+
                    form.btnMisc.PerformClick()
                    Ui.Type(form.rtbIF_trim, "-5" & vbCr, True)
                    Assert.Contains("IFTRIM=-5", Repeater.State("live"))

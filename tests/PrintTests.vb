@@ -13,7 +13,7 @@ Public Class PrintTests
                                   DirectCast(Ui.Controls(dialog).First(Function(c) c.Name = "button_ok"), Button).PerformClick()
                               End Sub)
 
-                   Dim folder = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+                   Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
                    Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {})
                    Ui.Dialogs(Sub() form.tsmPrint.PerformClick(),
                               Sub(dialog) Ui.Controls(dialog).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
