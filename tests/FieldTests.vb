@@ -15,6 +15,18 @@ Public Class FieldTests
     End Sub
 
     <Fact>
+    Sub EnterInTheReceiveFrequencySetsOnlyTheReceiveFrequency()
+        Ui.Run(Sub()
+                   Dim form = Ui.ReadForm()
+                   Dim tx = RadioData.FreqInfo.TXFreq
+                   Ui.Type(form.rtbRxFreq, "4565" & vbCr, True)
+                   Assert.Equal("456.500000", RadioData.FreqInfo.RXFreq)
+                   Assert.Equal("456.500000", form.lblSUM_RxFreq.Text)
+                   Assert.Equal(tx, RadioData.FreqInfo.TXFreq)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub FilterPairsFollowRepeatAllAndTheirChecksThroughSaveAndOpen()
         Ui.Run(Sub()
                    Dim form = Ui.ReadForm()
