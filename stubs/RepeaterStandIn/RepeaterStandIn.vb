@@ -136,13 +136,13 @@ Module RepeaterStandIn
                 ' A voice record for the AT25: its count field gives its length, and a header record
                 ' starts a new message.
                 cmd &= c
-                Send(c & c)
                 If Len(cmd) >= 4 AndAlso Len(cmd) = 4 + 2 * CInt("&H" & Mid(cmd, 3, 2)) Then
                     If Mid(cmd, 2, 1) = "0" Then voice.Clear()
                     voice.Add("S" & Mid(cmd, 2))
                     SaveState()
                     cmd = ""
                 End If
+                Send(c & c)
             Case "*"
                 cmd &= c
                 If Len(cmd) < 3 Then
@@ -282,9 +282,9 @@ Module RepeaterStandIn
             Case "4" : Send("4" & If(firmwareValid AndAlso FirmwareCrc32() = firmwareCrc, "1", "0") & vbCr)
             Case "5" : Send("5OK")
             Case "8", "9"
-                Send(c & "OK")
                 If firmwareValid Then boot = False
                 SaveState()
+                Send(c & "OK")
             Case Else : Send(c)
         End Select
     End Sub
