@@ -8,7 +8,7 @@ Public Class ReadTests
                    Assert.Equal("451.000000", form.rtbTxFreq.Text)
                    Assert.Equal("PX12345678", form.lblSUM_SerialNumber.Text)
                    Assert.Equal("PRINERIO-465NX", form.lblSUM_Model.Text)
-                   Assert.Equal("60", form.rtbPwrTblPot.Text)
+                   Assert.Equal(CStr(CInt("&H" & Mid(Repeater.State("image"), 2 * 160 + 1, 2))), form.rtbPwrTblPot.Text)
                    Assert.True(form.tsmProgram_Repeater.Enabled And form.btnSaveAlignment.Enabled And form.flpAlignment.Enabled)
 
                    form.rtbCustID.Text = "ACME 7"
