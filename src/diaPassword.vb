@@ -49,7 +49,10 @@ Public Class diaPassword
     End Sub
 
     Private Sub diaPassword_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
-        If Visible Then txtPassword.Clear()
+        If Visible Then
+            txtPassword.Clear()
+            txtPassword.Select()
+        End If
     End Sub
 
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK_Button.Click

@@ -1,12 +1,14 @@
 Public Class PasswordTests
     ''' <summary>
-    ''' Types a password into the password dialog; any message box is closed with OK.
+    ''' Types a password into the password dialog's focused control, then Enter through the form's
+    ''' key handling, which presses OK and leaves the focus there; any message box is closed with OK.
     ''' </summary>
     Private Shared Function Answer(ByVal password As String) As Action(Of Form)
         Return Sub(dialog)
                    If TypeOf dialog Is diaPassword Then
-                       DirectCast(dialog, diaPassword).txtPassword.Text = password
-                       DirectCast(dialog, diaPassword).OK_Button.PerformClick()
+                       Dim focused = dialog.ActiveControl
+                       If TypeOf focused Is TextBox Then focused.Text = password
+                       focused.PreProcessMessage(Message.Create(focused.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
                    Else
                        dialog.DialogResult = DialogResult.OK
                    End If
@@ -17,6 +19,8 @@ Public Class PasswordTests
     Sub AChangedPasswordIsAskedForOnReadAndOpen()
         Ui.Run(Sub()
                    Dim form = Ui.ReadForm()
+                   Assert.Contains("Change Password: The password must be six characters, or none for no password.",
+                                   Ui.Dialogs(Sub() form.tsmChangePassword.PerformClick(), Answer("abc")))
                    Ui.Dialogs(Sub() form.tsmChangePassword.PerformClick(), Answer("abc123"))
                    Ui.Dialogs(Sub() form.btnSaveAlignment.PerformClick())
                    Assert.StartsWith(BitConverter.ToString(Text.Encoding.ASCII.GetBytes("abc123")).Replace("-", ""), Mid(Repeater.State("image"), 201))
