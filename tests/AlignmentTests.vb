@@ -35,6 +35,31 @@ Public Class AlignmentTests
     End Sub
 
     <Fact>
+    Sub FactoryTuningPutsBackTheSavedCopyAndSaysWhenThereIsNone()
+        Ui.Run(Sub()
+                   Dim form = Ui.ReadForm()
+                   ' A repeater with no saved copy.
+                   form.SerialPort1.Close()
+                   Repeater.Stop()
+                   Repeater.Start()
+                   Ui.Dialogs(Sub() form.btnReadRadio.PerformClick())
+                   form.tcMain.SelectedTab = form.tpAutoAlignment
+                   Assert.Contains("CYMEREX: Factory defaults are corrupt. No changes have been made.", Ui.Dialogs(Sub() form.btnRecallAux.PerformClick()))
+
+                   form.tcMain.SelectedTab = form.tpDebug
+                   form.btnSave2Aux.PerformClick()
+                   form.tcMain.SelectedTab = form.tpAutoAlignment
+                   form.btnFrequency.PerformClick()
+                   form.rbHighPower.Checked = True
+                   Ui.Raise(form.hsPwrTblPot, "Scroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 60, 90))
+                   Assert.Contains("POWER=90", Repeater.State("live"))
+                   Assert.Contains("CYMEREX: Reset complete.", Ui.Dialogs(Sub() form.btnRecallAux.PerformClick()))
+                   Assert.Contains("POWER=60", Repeater.State("live"))
+                   form.tcMain.SelectedIndex = 0
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub TagRangesBoundWhatABoxAccepts()
         Dim box As New RichTextBox With {.Tag = "D|-125|-70|", .Text = "-70"}
         Assert.True(Types.Range.CompareMinMax(box))
