@@ -21,4 +21,34 @@ Public Class DebugTests
                End Sub)
     End Sub
 
+    <Fact>
+    Sub CarbonCopyOpenBringsBackTheFilesSerialAndNormalOpenKeepsTheRepeaters()
+        Ui.Run(Sub()
+                   Dim form = Ui.ReadForm()
+                   Dim serial = Function() Mid(Repeater.State("image"), 2 * 47 + 1, 20)
+                   Ui.Dialogs(Sub() form.btnReadRadio.PerformClick())
+                   Dim original = serial()
+                   Dim file = Function(carbon As Boolean) IO.Path.GetFullPath(If(carbon, "copy.ccf", "plain.rdf"))
+                   For Each carbon In {False, True}
+                       IO.File.Delete(file(carbon))
+                       form.cbCCmode.Checked = carbon
+                       Ui.Dialogs(Sub() form.tsmSaveFile.PerformClick(), Ui.ChooseFile(file(carbon)))
+                   Next
+                   ' Each file opened after the repeater's serial number has changed and been read.
+                   For Each carbon In {False, True}
+                       form.tcMain.SelectedTab = form.tpDebug
+                       form.rtbSerNumb.Text = "CHANGED"
+                       form.cmdProgSerNumb.PerformClick()
+                       Dim changed = serial()
+                       Assert.NotEqual(original, changed)
+                       Ui.Dialogs(Sub() form.btnReadRadio.PerformClick())
+                       form.cbCCmode.Checked = carbon
+                       Ui.Dialogs(Sub() form.tsmOpenFile.PerformClick(), Ui.ChooseFile(file(carbon)))
+                       Ui.Dialogs(Sub() form.btnSaveAlignment.PerformClick())
+                       Assert.Equal(If(carbon, original, changed), serial())
+                   Next
+                   form.cbCCmode.Checked = False
+                   form.tcMain.SelectedIndex = 0
+               End Sub)
+    End Sub
 End Class
