@@ -37,7 +37,7 @@ Public Class AlignmentTests
     <Fact>
     Sub FactoryTuningPutsBackTheSavedCopyAndSaysWhenThereIsNone()
         Ui.Run(Sub()
-                   Dim form = Ui.ReadForm()
+                   Dim form = Ui.MainForm()
                    ' A repeater with no saved copy.
                    form.SerialPort1.Close()
                    Repeater.Stop()

@@ -24,7 +24,7 @@ Public Class DebugTests
     <Fact>
     Sub CarbonCopyOpenBringsBackTheFilesSerialAndNormalOpenKeepsTheRepeaters()
         Ui.Run(Sub()
-                   Dim form = Ui.ReadForm()
+                   Dim form = Ui.MainForm()
                    Dim serial = Function() Mid(Repeater.State("image"), 2 * 47 + 1, 20)
                    Ui.Dialogs(Sub() form.btnReadRadio.PerformClick())
                    Dim original = serial()
