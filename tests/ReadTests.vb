@@ -30,7 +30,7 @@ Public Class ReadTests
                    Finally
                        Repeater.Start(False)
                        form.StartThread()
-                       Ui.WaitFor(Function() form.lblComStatus.Text = "Connected")
+                       Ui.WaitConnected(form)
                    End Try
                End Sub)
     End Sub

@@ -16,7 +16,7 @@ Public Class StartTests
                        IO.File.Move("usb-devices.hidden", "usb-devices.txt")
                        debugEn = True
                    End Try
-                   Ui.WaitFor(Function() fresh.lblComStatus.Text = "Connected")
+                   Ui.WaitConnected(fresh)
                    Assert.True(fresh.mnuRepeater.Enabled)
                    fresh.Dispose()
                End Sub)

@@ -47,10 +47,18 @@ Module Ui
             Repeater.Start()
             debugEn = True
             form.Show()
-            WaitFor(Function() form.lblComStatus.Text = "Connected")
+            WaitConnected(form)
         End If
         Return form
     End Function
+
+    ''' <summary>
+    ''' Waits until the search thread has run EnableMenus_wComm through: the label is its first
+    ''' line and btnClearEvent its last, and the test's own thread may look between the two.
+    ''' </summary>
+    Sub WaitConnected(ByVal form As frmMainScrn)
+        WaitFor(Function() form.lblComStatus.Text = "Connected" And form.btnClearEvent.Enabled)
+    End Sub
 
     ''' <summary>
     ''' The main form after a read of the repeater, which enables editing and alignment.
