@@ -19,10 +19,11 @@ Public Class PrintTests
                               Sub(dialog) Ui.Controls(dialog).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
                    Ui.WaitFor(Function() IO.Directory.Exists(folder) AndAlso IO.Directory.GetFiles(folder).Except(before).Any(), 30)
                    Threading.Thread.Sleep(1000)
-                   Dim printed = Run("pdftotext", "-layout """ & IO.Directory.GetFiles(folder).Except(before).First() & """ -")
+                   Dim pdf = """" & IO.Directory.GetFiles(folder).Except(before).First() & """"
+                   Dim printed = Run("pdftotext", "-layout " & pdf & " -")
                    Assert.Contains("451.000000", printed)
                    Assert.Contains(form.lblNumofPTTs.Text, printed)
-                   Assert.Contains("841 x 594", Run("pdfinfo", """" & IO.Directory.GetFiles(folder).Except(before).First() & """"))
+                   Assert.Contains("841 x 594", Run("pdfinfo", pdf))
 
                    Dim shown As String = ""
                    Ui.Dialogs(Sub() form.tsmPrintPreview.PerformClick(),

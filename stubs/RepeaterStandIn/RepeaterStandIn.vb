@@ -66,9 +66,7 @@ Module RepeaterStandIn
             If c = vbCr Then
                 writeMode = False
                 If Len(hexData) = 480 Then
-                    For i As Integer = 0 To 239
-                        image(i) = CByte("&H" & Mid(hexData, 2 * i + 1, 2))
-                    Next
+                    FromHex(hexData).CopyTo(image, 0)
                     SaveState()
                     Send("OK" & vbCrLf)
                 Else
@@ -136,7 +134,7 @@ Module RepeaterStandIn
                 ' A voice record for the AT25: its count field gives its length, and a header record
                 ' starts a new message.
                 cmd &= c
-                If Len(cmd) >= 4 AndAlso Len(cmd) = 4 + 2 * CInt("&H" & Mid(cmd, 3, 2)) Then
+                If RecordComplete(cmd) Then
                     If Mid(cmd, 2, 1) = "0" Then voice.Clear()
                     voice.Add("S" & Mid(cmd, 2))
                     SaveState()
@@ -202,8 +200,8 @@ Module RepeaterStandIn
             Case "78" : Execute = "CWID" & vbCrLf
             Case "17" : channel = CInt(args)
             Case "98" : pattern = CInt(args)
-            Case "15" : image(Choose(TrimSlot(), 127, 131, 130, 127)) = value
-            Case "16" : image(Choose(TrimSlot(), 126, 129, 128, 126)) = value
+            Case "15" : image(TrimByte(True)) = value
+            Case "16" : image(TrimByte(False)) = value
             Case "18" : image(3) = value
             Case "71" : image(132) = value
             Case "46" : image(160) = value
@@ -254,7 +252,7 @@ Module RepeaterStandIn
     Private Sub TakeBoot(ByVal c As Char)
         If cmd <> "" Then
             cmd &= c
-            If Len(cmd) >= 4 AndAlso Len(cmd) = 4 + 2 * CInt("&H" & Mid(cmd, 3, 2)) Then
+            If RecordComplete(cmd) Then
                 Dim good As Boolean = RecordChecksumOk(cmd)
                 If Mid(cmd, 2, 1) = "0" Then
                     firmware.Clear()
@@ -289,6 +287,13 @@ Module RepeaterStandIn
         End Select
     End Sub
 
+    ''' <summary>
+    ''' True once an S-record has as many characters as its count field gives.
+    ''' </summary>
+    Private Function RecordComplete(ByVal record As String) As Boolean
+        Return Len(record) >= 4 AndAlso Len(record) = 4 + 2 * CInt("&H" & Mid(record, 3, 2))
+    End Function
+
     Private Function RecordChecksumOk(ByVal record As String) As Boolean
         Dim sum As Integer
         For i As Integer = 3 To Len(record) - 1 Step 2
@@ -312,14 +317,14 @@ Module RepeaterStandIn
     End Function
 
     ''' <summary>
-    ''' The trim slot of the channel that *17 chose: 1 C0, 2 C+, 3 C-, 4 any other.
+    ''' The image byte of the receive trim, or of the transmit trim, of the channel that *17 chose:
+    ''' C+ (1), C- (2), or C0's for C0 (3) and any other.
     ''' </summary>
-    Private Function TrimSlot() As Integer
+    Private Function TrimByte(ByVal receive As Boolean) As Integer
         Select Case channel
-            Case 3 : Return 1
-            Case 1 : Return 2
-            Case 2 : Return 3
-            Case Else : Return 4
+            Case 1 : Return If(receive, 131, 129)
+            Case 2 : Return If(receive, 130, 128)
+            Case Else : Return If(receive, 127, 126)
         End Select
     End Function
 
@@ -368,7 +373,7 @@ Module RepeaterStandIn
 
     Private Function StateText() As String
         Return "CHANNEL=" & channel & " PATTERN=" & pattern & " TX=" & transmitting & " CWID=" & cwid &
-            " RXTRIM=" & (image(Choose(TrimSlot(), 127, 131, 130, 127)) - 128) & " TXTRIM=" & (image(Choose(TrimSlot(), 126, 129, 128, 126)) - 128) &
+            " RXTRIM=" & (image(TrimByte(True)) - 128) & " TXTRIM=" & (image(TrimByte(False)) - 128) &
             " IFTRIM=" & (image(132) - 128) & " CWIDLEVEL=" & image(3) & " POWER=" & image(160) & " LOWPOWER=" & image(35) &
             " BALANCE=" & image(152) & " DEVIATION=" & image(156) & " VOICE=" & voice.Count & " FIRMWARE=" & firmware.Count
     End Function
