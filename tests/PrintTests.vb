@@ -13,6 +13,7 @@ Public Class PrintTests
                                   DirectCast(Ui.Controls(dialog).First(Function(c) c.Name = "button_ok"), Button).PerformClick()
                               End Sub)
 
+                   Assert.Contains("451.000000", Preview(form))
                    Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
                    Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder), {})
                    Ui.Dialogs(Sub() form.tsmPrint.PerformClick(),
@@ -23,20 +24,31 @@ Public Class PrintTests
                    Dim printed = Run("pdftotext", "-layout " & pdf & " -")
                    Assert.Contains("451.000000", printed)
                    Assert.Contains(form.lblNumofPTTs.Text, printed)
+                   Assert.Contains(form.lblSUM_CarrierDetecton.Text, printed)
                    Assert.Contains("841 x 594", Run("pdfinfo", pdf))
 
-                   Dim shown As String = ""
-                   Ui.Dialogs(Sub() form.tsmPrintPreview.PerformClick(),
-                              Sub(dialog)
-                                  Ui.WaitFor(Function() Report(form).Contains("Usage"))
-                                  shown = Report(form)
-                                  dialog.Close()
-                              End Sub)
-                   Assert.Contains("451.000000", shown)
+                   before = IO.Directory.GetFiles(folder)
+                   Assert.Contains("451.000000", Preview(form))
+                   Threading.Thread.Sleep(5000)
+                   Assert.Empty(IO.Directory.GetFiles(folder).Except(before))
                    Assert.True(form.PrintDocument1.DefaultPageSettings.Landscape)
                    form.cbPrintUsage.Checked = False
                End Sub)
     End Sub
+
+    ''' <summary>
+    ''' The report that Print Preview shows, with its dialog closed again.
+    ''' </summary>
+    Private Shared Function Preview(ByVal form As frmMainScrn) As String
+        Dim shown As String = ""
+        Ui.Dialogs(Sub() form.tsmPrintPreview.PerformClick(),
+                   Sub(dialog)
+                       Ui.WaitFor(Function() Report(form).Contains("Usage"))
+                       shown = Report(form)
+                       dialog.Close()
+                   End Sub)
+        Return shown
+    End Function
 
     Private Shared Function Run(ByVal program As String, ByVal arguments As String) As String
         Return Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
