@@ -85,13 +85,13 @@ Module Comm
         Echo = ""
         Dim loc As Int32
         loc = &H1E2
-        SendCommandToRadio("*08", 240, Echo)  ' get entire ID mem map
-        If Len(Echo) < 240 Then
+        SendCommandToRadio("*08", 247, Echo)  ' get entire ID mem map
+        If Len(Echo) < 247 Then
             ListenForModel = False
             Exit Function
         End If
         ' The reply has six characters ahead of the map, so byte i comes from 1-based position i +
-        ' 7.
+        ' 7, and a whole reply is 247 characters.
         For i = 0 To 240
             inbuf(i) = Asc(Mid(Echo, i + 7, 1))
         Next

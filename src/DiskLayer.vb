@@ -129,11 +129,16 @@ Module DiskLayer
 
 
             FileName = OpenFileDialog1.FileName
-            ' A file shorter than 48 bytes throws while reading the header. Missing data bytes
-            ' become 0 through the catch below.
-            Using fs As New BinaryReader(File.Open(FileName, FileMode.Open))
+            ' The file is opened for reading only, so a read-only file loads too. Missing header
+            ' and data bytes become 0 through the catches below, and a short header fails the ID
+            ' check.
+            Using fs As New BinaryReader(File.Open(FileName, FileMode.Open, FileAccess.Read))
                 For i = 0 To &H2F
-                    magicHeader(i) = fs.ReadByte
+                    Try
+                        magicHeader(i) = fs.ReadByte
+                    Catch ex As Exception
+                        magicHeader(i) = 0
+                    End Try
                 Next i
                 For i = 0 To &HEF
                     Try

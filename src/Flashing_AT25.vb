@@ -18,8 +18,9 @@ Module Flashing_AT25
     Private StatusBarUpdates As Boolean
     Public DoFlash As Boolean = True
     ''' <summary>
-    ''' Pass one counts lines for the progress bar; pass two sends each record. The extension test
-    ''' is case-sensitive, so "srec" or "hex" sends nothing.
+    ''' Pass one counts lines for the progress bar; pass two sends each record. A file with any
+    ''' other extension sends nothing, and it or a character without an echo is reported as a
+    ''' failure.
     ''' </summary>
     Public Sub Process_srec_for_AT25(ByVal Filename As String)
         Dim lcount As Integer
@@ -31,12 +32,13 @@ Module Flashing_AT25
         lcount = 0
         file = My.Computer.FileSystem.OpenTextFileReader(Filename)
 
-        If Right(Filename, 4) = "SREC" Or Right(Filename, 3) = "HEX" Or Right(Filename, 3) = "S19" Then
+        If UCase(Right(Filename, 4)) = "SREC" Or UCase(Right(Filename, 3)) = "HEX" Or UCase(Right(Filename, 3)) = "S19" Then
             Do While file.EndOfStream = False
                 sInputBuffer = file.ReadLine()
                 lcount += 1
             Loop
         End If
+        file.Close()
 
         frmMainScrn.lblStatusBar.Text = "Flashing AT25 with NXDN voice Packets"
         frmMainScrn.LabelStatus.Text = "Flashing AT25"
@@ -47,8 +49,10 @@ Module Flashing_AT25
         frmMainScrn.Refresh()
         frmMainScrn.Height = 600
         sequence = 0
+        Flash_result = False
         file = My.Computer.FileSystem.OpenTextFileReader(Filename)
-        If Right(Filename, 4) = "SREC" Or Right(Filename, 3) = "HEX" Or Right(Filename, 3) = "S19" Then
+        If UCase(Right(Filename, 4)) = "SREC" Or UCase(Right(Filename, 3)) = "HEX" Or UCase(Right(Filename, 3)) = "S19" Then
+            Flash_result = True
             Do While file.EndOfStream = False
                 percentcomplete = Fix((sequence / lcount) * 100)
                 frmMainScrn.ProgressBar.Value = percentcomplete
@@ -63,18 +67,22 @@ Module Flashing_AT25
                 sequence += 1
             Loop
         End If
+        file.Close()
 
         frmMainScrn.Cursor = Cursors.Default
         frmMainScrn.ProgressBar.Visible = False
         frmMainScrn.FrameStatus.Visible = False
         frmMainScrn.Height = 540
 
-        Flash_result = True
-        MsgBox("Successfully flashed File.")
+        If Flash_result Then
+            MsgBox("Successfully flashed File.")
+        Else
+            MsgBox("Flashing File failed.", MsgBoxStyle.Critical)
+        End If
     End Sub
     ''' <summary>
     ''' Sends one character per call, waiting up to 1 second for a 1-byte echo plus 2 ms. A
-    ''' 40-character record takes at least 80 ms.
+    ''' 40-character record takes at least 80 ms. A character without an echo clears Flash_result.
     ''' </summary>
     Public Sub AT25SerialPort1_Write(ByVal sbuffer As String)
 
@@ -87,6 +95,7 @@ Module Flashing_AT25
 Top:
         out = (Mid(sbuffer, iCount, 1))
         SendFChar(out, 1, 1, Echo)
+        If Echo = "" Then Flash_result = False
 
         Sleep(2)
         iCount = iCount + 1

@@ -251,9 +251,9 @@ Partial Class frmMainScrn
             End If
 
             ' Stored values carry the 32768 offset once set by the scroll handlers; strip it
-            ' before sending, e.g. 32808 sends 40. Values up to 32768 are sent as stored.
+            ' before sending, e.g. 32808 sends 40. Values below 32768 are sent as stored.
             Resp = Types.RadioData.FreqInfo.Ch0Dev
-            If Resp > 32768 Then Resp -= 32768
+            If Resp >= 32768 Then Resp -= 32768
 
             ' Deviation is resent before balance, with 100 ms between them.
             CommandString = "*20" + formattedHexint(Resp, 2)
@@ -262,7 +262,7 @@ Partial Class frmMainScrn
             Sleep(100)          '''' 100mSec delay
 
             Resp = Types.RadioData.FreqInfo.Ch0Bal
-            If Resp > 32768 Then Resp -= 32768
+            If Resp >= 32768 Then Resp -= 32768
 
             CommandString = "*19" + formattedHexint(Resp, 2)
             ByteCount = 12
@@ -324,7 +324,7 @@ Partial Class frmMainScrn
             End If
 
             Resp = Types.RadioData.FreqInfo.Ch0Dev
-            If Resp > 32768 Then Resp -= 32768
+            If Resp >= 32768 Then Resp -= 32768
 
             CommandString = "*20" + formattedHexint(Resp, 2)
             ByteCount = 12
@@ -332,7 +332,7 @@ Partial Class frmMainScrn
             Sleep(100)          '''' 100mSec delay
 
             Resp = Types.RadioData.FreqInfo.Ch0Bal
-            If Resp > 32768 Then Resp -= 32768
+            If Resp >= 32768 Then Resp -= 32768
 
             CommandString = "*19" + formattedHexint(Resp, 2)
             ByteCount = 12

@@ -141,8 +141,6 @@ Partial Friend Class frmMainScrn
             rtbMODBAL.Text = CStr(i)
             rtbMODBAL.SelectionAlignment = HorizontalAlignment.Center
 
-            If rtbMODBAL.Text = "0" Then Stop
-
             lblSumCustomBal.Text = rtbMODBAL.Text
             ' High and low auto balance both write Ch0Bal, so the last slider moved decides the
             ' stored value.
@@ -177,8 +175,6 @@ Partial Friend Class frmMainScrn
             i = hex2numDbl(Mid(Echo, 11, 2))
             rtbMODBAL.Text = CStr(i)
             rtbMODBAL.SelectionAlignment = HorizontalAlignment.Center
-
-            If rtbMODBAL.Text = "0" Then Stop
 
             lblSumCustomBal.Text = rtbMODBAL.Text
             ' Shares Ch0Bal and rtbMODBAL with the high balance slider; the last one moved wins.

@@ -180,8 +180,9 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
         Dim MyValue As String
         Dim MyHex As String
 
-        ' The text must end in two digits, or CByte throws before anything is sent.
-        MyValue = Microsoft.VisualBasic.Right(rtbYear.Text, 2)
+        ' The text must end in a number, or CByte throws before anything is sent. One digit is
+        ' sent with a leading zero, so "7" goes out as "07".
+        MyValue = Format(CByte(Microsoft.VisualBasic.Right(rtbYear.Text, 2)), "00")
         Types.RadioData.ReadOnlys.EEDOMYR = CByte(MyValue)
         MyHex = "*02" & formattedHexint(96, 4)
         ' Each character is sent as its ASCII code in hex, not as a number. For example, "47" goes
@@ -191,7 +192,7 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
         Next
         SendCommandToRadio(MyHex & Chr(13), 58, Echo)
 
-        MyValue = Microsoft.VisualBasic.Right(rtbWeek.Text, 2)
+        MyValue = Format(CByte(Microsoft.VisualBasic.Right(rtbWeek.Text, 2)), "00")
         Types.RadioData.ReadOnlys.EEDOMWK = CByte(MyValue)
         MyHex = "*02" & formattedHexint(98, 4)
         For cnt = 1 To 2

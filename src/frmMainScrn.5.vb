@@ -312,9 +312,11 @@ Partial Friend Class frmMainScrn
     End Sub
 
     Private Sub SaveFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmSaveFile.Click
-        CommitMainData()
-        ' RadioDataToOutbuf forms outBuf from RadioData.
-        If Not RadioDataToOutbuf(RadioData, RadioType, ModelName, FWRev, MemMapID, inbuf) Then
+        ' RadioDataToOutbuf forms outBuf from RadioData, once CommitMainData has taken the form's
+        ' values into it.
+        If Not CommitMainData() Then
+            MsgBox("Error saving data from this form...", MsgBoxStyle.OkCancel, "Form System Error")
+        ElseIf Not RadioDataToOutbuf(RadioData, RadioType, ModelName, FWRev, MemMapID, inbuf) Then
             MsgBox("Error forming output data...", MsgBoxStyle.OkCancel, "Output Data Error")
         Else
             ' Copies the 241 bytes 0 to 240 of outBuf into inbuf, so inbuf holds the formed image

@@ -136,9 +136,10 @@ Partial Friend Class frmMainScrn
         ' Weeks start on Monday, and week 1 is the first week with four days in the new year. Both
         ' values come from today's date, not from the radio.
         day = DatePart(DateInterval.WeekOfYear, Date.Today, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
-        ' DatePart Year gives the calendar year. In the first or last days of a year, the week
-        ' above can belong to the neighbouring year.
+        ' DatePart Year gives the calendar year. In the first days of January the week above is
+        ' the last week of the year before, so that year is taken.
         year = DatePart(DateInterval.Year, Date.Today, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
+        If day > 50 And Date.Today.Month = 1 Then year -= 1
 
         'Year
         rtbYear.Text = year.ToString

@@ -132,7 +132,6 @@ Partial Friend Class frmMainScrn
                     cMod = hex2numDbl(Mid(Echo, 11, 2))
                     rtbMODBAL.Text = cMod
                     rtbMODBAL.SelectionAlignment = HorizontalAlignment.Center
-                    If rtbMODBAL.Text = "0" Then Stop
                     lblSumCustomBal.Text = rtbMODBAL.Text
 					Me.Cursor = System.Windows.Forms.Cursors.Default
 				Else
@@ -150,7 +149,6 @@ Partial Friend Class frmMainScrn
                     cMod = hex2numDbl(Mid(Echo, 11, 2))
                     rtbMODBAL.Text = cMod
                     rtbMODBAL.SelectionAlignment = HorizontalAlignment.Center
-                    If rtbMODBAL.Text = "0" Then Stop
                     lblSumCustomBal.Text = rtbMODBAL.Text
 					Me.Cursor = System.Windows.Forms.Cursors.Default
 				Else
@@ -183,7 +181,6 @@ Partial Friend Class frmMainScrn
 					sender.text = OldValue
 				End If
                 If sender.Text = "" And OldValue <> "" Then sender.Text = OldValue
-                If sender.Text = "0" Then Stop
 				lblSumCustomBal.Text = sender.Text
 			Case "rtbPwrTblPot"
 				If Range.CompareMinMax(sender) Then
@@ -205,6 +202,7 @@ Partial Friend Class frmMainScrn
 					End If
 
 					Comm.SendCommandToRadio(sCmd, 12, Echo)
+					Me.Cursor = System.Windows.Forms.Cursors.Default
 				Else
 					sender.text = OldValue
 				End If
@@ -260,9 +258,9 @@ Partial Friend Class frmMainScrn
 				End If
 			Case "rtbTXTimeOutTimer"
                 ' Rounds to one decimal before the range check. For example, "2.37" becomes 23.7,
-                ' CShort rounds it to 24, and the result is "2.4". CDbl throws on empty or
-                ' non-numeric text, and CShort overflows above 3276.7.
-                sender.Text = (CShort(CDbl(sender.Text) * 10) / 10).ToString
+                ' CInt rounds it to 24, and the result is "2.4". Empty or non-numeric text is
+                ' replaced by the value the box had on entry.
+                sender.Text = If(IsNumeric(sender.Text), (CInt(CDbl(sender.Text) * 10) / 10).ToString, OldValue)
                 
 				If Range.CompareMinMax(sender) Then
 					' Assigning the text to an Integer rounds it to a whole number, so "2.4" is
@@ -284,7 +282,7 @@ Partial Friend Class frmMainScrn
 					lblSUM_TX_timeout.Text = rtbTXTimeOutTimer.Text & " min"
 				End If
 			Case "rtbIDTXInterval"
-                sender.Text = (CShort(CDbl(sender.Text) * 10) / 10).ToString
+                sender.Text = If(IsNumeric(sender.Text), (CInt(CDbl(sender.Text) * 10) / 10).ToString, OldValue)
 				If Range.CompareMinMax(sender) Then
 					i = sender.Text
 					sender.Text = CStr(i)
@@ -316,7 +314,7 @@ Partial Friend Class frmMainScrn
 				' 65535 bypasses all validation and is kept as entered.
 				If sender.text <> "65535" Then
 					If sender.Text <> "" Then
-						If Val(sender.Text = 0) <> 0 Then
+						If Val(sender.Text) = 0 Then
 							sender.Text = ""
 						End If
 					End If

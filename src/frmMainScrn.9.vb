@@ -120,7 +120,6 @@ Partial Friend Class frmMainScrn
 						& RadioData.ReadOnlys.RADFRQL & " to " & RadioData.ReadOnlys.RADFRQH & " MHz.", _
 						MsgBoxStyle.Exclamation, "Warning!")
 					CurText.ForeColor = Color.Black
-					OldValue = Format(Val(CurText.Text), "###.000000")
 					CurText.Text = OldValue
 
 				End If

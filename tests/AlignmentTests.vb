@@ -11,6 +11,8 @@ Public Class AlignmentTests
                    Ui.Type(form.rtbRXFreqTrim1, "-7" & vbCr, True)
                    Assert.Contains("RXTRIM=-7", Repeater.State("live"))
                    Assert.Equal("-7", form.lblSUM_RxCplus.Text)
+                   Ui.Type(form.rtbTXFreqTrim, "-3" & vbCr, True)
+                   Assert.Equal("-3", form.rtbTXFreqTrim.Text)
 
                    form.btnDevBal.PerformClick()
                    form.rbAutoDevU1.Checked = True

@@ -7,7 +7,7 @@ Public Class DebugTests
                    form.rtbSerNumb.Text = "SN00000042"
                    form.cmdProgSerNumb.PerformClick()
                    form.rtbYear.Text = "2031"
-                   form.rtbWeek.Text = "09"
+                   form.rtbWeek.Text = "9"
                    form.btnProgDateOfMan.PerformClick()
                    Ui.Dialogs(Sub() form.btnReadRadio.PerformClick())
                    Assert.Equal("SN00000042", form.lblSUM_SerialNumber.Text)

@@ -51,6 +51,12 @@ Public Class FirmwareTests
                    Application.DoEvents()
                    Assert.Contains("Successfully flashed File.", String.Join(";", Ui.Dialogs(Sub() form.btnProgAT25.PerformClick())))
                    Assert.Equal(String.Join(";", IO.File.ReadAllLines("NXDN_Low_Voltage_Warning.SREC")), Repeater.State("voice"))
+
+                   ' A voice file chosen with a lower-case extension is sent too.
+                   Dim lines = IO.File.ReadAllLines("NXDN_Low_Voltage_Warning.SREC").Take(2).ToArray()
+                   IO.File.WriteAllLines("voice.srec", lines)
+                   Assert.Contains("Successfully flashed File.", String.Join(";", Ui.Dialogs(Sub() Process_srec_for_AT25(IO.Path.GetFullPath("voice.srec")))))
+                   Assert.Equal(String.Join(";", lines), Repeater.State("voice"))
                    form.tcMain.SelectedIndex = 0
                End Sub)
     End Sub
