@@ -1,6 +1,5 @@
 ''' <summary>
-''' The program's shared state. Code that names this module Globals_Renamed reaches it through the
-''' project's Import alias.
+''' The program's shared state.
 ''' </summary>
 Public Module Globals
     Public FileCancel As Boolean

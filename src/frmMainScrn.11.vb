@@ -351,7 +351,7 @@ Partial Friend Class frmMainScrn
 		Dim ID As String
 		Dim IDint As Short
 		' No commands are sent while the form is being set up.
-		If Globals_Renamed.Initializing Then Exit Sub
+		If Globals.Initializing Then Exit Sub
 		Me.Cursor = Cursors.WaitCursor
 		
 		' When btnTransmit shows red it is clicked once, so the trim target is not switched while
@@ -457,10 +457,10 @@ Partial Friend Class frmMainScrn
 	Private Sub rbCentrFreq_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rbCentrFreq.CheckedChanged
 		Dim ID As String
 		Dim IDint As Short
-		If Globals_Renamed.Initializing Then Exit Sub
+		If Globals.Initializing Then Exit Sub
 		' Also skipped while reading is set, so values loaded during a read do not send commands
 		' to the radio.
-		If Globals_Renamed.reading Then Exit Sub
+		If Globals.reading Then Exit Sub
 		'this routine gets called twice by any radio button click.
 		
         Me.Cursor = Cursors.WaitCursor

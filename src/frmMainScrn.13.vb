@@ -27,7 +27,7 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
                 btCD_CAL_LOW.Text = hexVal
                 MyHex = Microsoft.VisualBasic.Right("0000" + CStr(0 - hexVal * 10), 4)
                 sender.Text = hexVal
-                sender.MaxLength = Globals_Renamed.MyLength
+                sender.MaxLength = Globals.MyLength
                 sender.Focus()
                 sender.Select(counter, sender.Text.Length)
                 ' Adding 65536 gives the 16-bit two's-complement form of the negative value. For
@@ -156,7 +156,7 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
             rtbPowerLevelInc.Text = hexVal
 
             sender.Text = hexVal
-            sender.MaxLength = Globals_Renamed.MyLength
+            sender.MaxLength = Globals.MyLength
             sender.Focus()
             sender.Select(counter, sender.Text.Length)
             ' Address 34 takes a single byte, sent as two hex digits. For example, 10 goes out as
