@@ -1,5 +1,3 @@
-Imports CYMEREX.Types.RadioData.FeaturesAndOptions
-Imports CYMEREX.Views
 Imports CYMEREX.Comm
 Imports CYMEREX.Types
 Imports CYMEREX.Utils

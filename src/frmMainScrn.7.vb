@@ -1,5 +1,4 @@
 Imports Microsoft.VisualBasic.FileIO
-Imports PRINERIO.USB
 
 Partial Friend Class frmMainScrn
     Inherits System.Windows.Forms.Form
