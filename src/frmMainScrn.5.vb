@@ -254,29 +254,29 @@ Partial Friend Class frmMainScrn
         ' mapped to text below.
         If result <= rc Then
             Select Case result
-                Case 2
+                Case SE_ERR_FNF
                     ErrMessage = "'" & "PRINERIO-PCPS_Programmer.pdf" & "' " & "File not found"
-                Case 3
+                Case SE_ERR_PNF
                     ErrMessage = "Path not found"
-                Case 5
+                Case SE_ERR_ACCESSDENIED
                     ErrMessage = "Access denied"
-                Case 8
+                Case SE_ERR_OOM
                     ErrMessage = "Out of memory"
-                Case 32
+                Case SE_ERR_DLLNOTFOUND
                     ErrMessage = "DLL not found"
-                Case 26
+                Case SE_ERR_SHARE
                     ErrMessage = "A sharing violation occurred"
-                Case 27
+                Case SE_ERR_ASSOCINCOMPLETE
                     ErrMessage = "Incomplete or invalid file association"
-                Case 28
+                Case SE_ERR_DDETIMEOUT
                     ErrMessage = "DDE Time out"
-                Case 29
+                Case SE_ERR_DDEFAIL
                     ErrMessage = "DDE transaction failed"
-                Case 30
+                Case SE_ERR_DDEBUSY
                     ErrMessage = "DDE busy"
-                Case 31
+                Case SE_ERR_NOASSOC
                     ErrMessage = "No association for file extension"
-                Case 11
+                Case ERROR_BAD_FORMAT
                     ErrMessage = "Invalid EXE file or error in EXE image"
                 Case Else : ErrMessage = "Unknown error"
             End Select
