@@ -348,8 +348,8 @@ Partial Friend Class frmMainScrn
 	''' carrier mode and trim commands can go to the radio more than once per click.
 	''' </summary>
 	Private Sub rbFactoryFreq_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rbczero1.CheckedChanged, rbCplus1.CheckedChanged, rbCminus1.CheckedChanged
-		Dim ID As String
-		Dim IDint As Short
+		Dim CommandString As String
+		Dim ByteCount As Short
 		' No commands are sent while the form is being set up.
 		If Globals.Initializing Then Exit Sub
 		Me.Cursor = Cursors.WaitCursor
@@ -369,17 +369,17 @@ Partial Friend Class frmMainScrn
 		' NXDN1031_flag picks the carrier mode command: *9806 when it is False, *9804 when it is
 		' True. Only the *9806 branch also ticks rbTXCarrierMode.
 		If Not NXDN1031_flag Then
-            ID = "*9806" 'make sure the Carrier mode is still set correctly
-            IDint = 12
-            Call SendCommandToRadio(ID, IDint, Echo)
+            CommandString = "*9806" 'make sure the Carrier mode is still set correctly
+            ByteCount = 12
+            Call SendCommandToRadio(CommandString, ByteCount, Echo)
             Call Sleep(100)
             ' Setting Checked raises rbTXCarrierMode's own CheckedChanged when the value actually
             ' changes.
             rbTXCarrierMode.Checked = True
 		Else
-			ID = "*9804" 'make sure the Carrier mode (DMR) is still set correctly
-			IDint = 12
-			Call SendCommandToRadio(ID, IDint, Echo)
+			CommandString = "*9804" 'make sure the Carrier mode (DMR) is still set correctly
+			ByteCount = 12
+			Call SendCommandToRadio(CommandString, ByteCount, Echo)
 			Call Sleep(100)
 		End If
 		
@@ -399,9 +399,9 @@ Partial Friend Class frmMainScrn
             rtbRXFreqTrim1.Text = CStr(RadioData.FreqInfo.RxTrim)
             rtbTXFreqTrim.Text = CStr(RadioData.FreqInfo.TxTrim)
 
-            ID = "*1703"
-            IDint = 12
-            Call SendCommandToRadio(ID, IDint, Echo)
+            CommandString = "*1703"
+            ByteCount = 12
+            Call SendCommandToRadio(CommandString, ByteCount, Echo)
 
 		End If
 		If rbCplus1.Checked Then
@@ -411,9 +411,9 @@ Partial Friend Class frmMainScrn
             rtbRXFreqTrim1.Text = CStr(RadioData.FreqInfo.RxCplus)
             rtbTXFreqTrim.Text = CStr(RadioData.FreqInfo.TxCplus)
 
-            ID = "*1701"
-            IDint = 12
-            Call SendCommandToRadio(ID, IDint, Echo)
+            CommandString = "*1701"
+            ByteCount = 12
+            Call SendCommandToRadio(CommandString, ByteCount, Echo)
 
 		End If
 		If rbCminus1.Checked Then
@@ -423,9 +423,9 @@ Partial Friend Class frmMainScrn
             rtbRXFreqTrim1.Text = CStr(RadioData.FreqInfo.RxCminus)
             rtbTXFreqTrim.Text = CStr(RadioData.FreqInfo.TxCminus)
 
-			ID = "*1702"
-			IDint = 12
-            Call SendCommandToRadio(ID, IDint, Echo)
+			CommandString = "*1702"
+			ByteCount = 12
+            Call SendCommandToRadio(CommandString, ByteCount, Echo)
 		End If
 		
 		' Alignment applies to the current selection, so it is set again after the Text is
@@ -438,9 +438,9 @@ Partial Friend Class frmMainScrn
 		If tcMain.SelectedTab.Name = "tpAutoAlignment" Then
             'set the centre freq pot to the current saved value,
             'since we only want to move the point pot at this time.
-            ID = "*15" & formattedHexint(CInt(CDbl(rtbRXFreqTrim1.Text) + 128), 2)
-			IDint = 12
-			Call SendCommandToRadio(ID, IDint, Echo)
+            CommandString = "*15" & formattedHexint(CInt(CDbl(rtbRXFreqTrim1.Text) + 128), 2)
+			ByteCount = 12
+			Call SendCommandToRadio(CommandString, ByteCount, Echo)
 		End If
 		' This pause blocks the UI thread for 300 ms, and the wait cursor is cleared only after it
 		' ends.
@@ -455,8 +455,8 @@ Partial Friend Class frmMainScrn
 	''' button was checked or unchecked.
 	''' </summary>
 	Private Sub rbCentrFreq_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rbCentrFreq.CheckedChanged
-		Dim ID As String
-		Dim IDint As Short
+		Dim CommandString As String
+		Dim ByteCount As Short
 		If Globals.Initializing Then Exit Sub
 		' Also skipped while reading is set, so values loaded during a read do not send commands
 		' to the radio.
@@ -483,23 +483,23 @@ Partial Friend Class frmMainScrn
         rtbRXFreqTrim1.Text = CStr(RadioData.FreqInfo.RxTrim)
         rtbTXFreqTrim.Text = CStr(RadioData.FreqInfo.TxTrim)
 
-		ID = "*1700"
-		IDint = 12
-		Call SendCommandToRadio(ID, IDint, Echo)
+		CommandString = "*1700"
+		ByteCount = 12
+		Call SendCommandToRadio(CommandString, ByteCount, Echo)
 		' Each command is followed by a 100 ms pause before the next is sent, the same as in the
 		' factory handler.
 		Call Sleep(100)
 		
 		If Not NXDN1031_flag Then
-			ID = "*9806" 'make sure the Carrier mode is still set correctly
-			IDint = 12
-            Call SendCommandToRadio(ID, IDint, Echo)
+			CommandString = "*9806" 'make sure the Carrier mode is still set correctly
+			ByteCount = 12
+            Call SendCommandToRadio(CommandString, ByteCount, Echo)
             Call Sleep(100)
             rbTXCarrierMode.Checked = True
         Else
-			ID = "*9804" 'make sure the Carrier mode (DMR) is still set correctly
-			IDint = 12
-            Call SendCommandToRadio(ID, IDint, Echo)
+			CommandString = "*9804" 'make sure the Carrier mode (DMR) is still set correctly
+			ByteCount = 12
+            Call SendCommandToRadio(CommandString, ByteCount, Echo)
             Call Sleep(100)
         End If
 		
@@ -510,9 +510,9 @@ Partial Friend Class frmMainScrn
 		
 		' Text was just set from CStr(RxTrim), so this sends RxTrim + 128, for example 128 for a
 		' trim of 0.
-		ID = "*15" & formattedHexint(CInt(CDbl(rtbRXFreqTrim1.Text) + 128), 2)
-		IDint = 12
-		Call SendCommandToRadio(ID, IDint, Echo)
+		CommandString = "*15" & formattedHexint(CInt(CDbl(rtbRXFreqTrim1.Text) + 128), 2)
+		ByteCount = 12
+		Call SendCommandToRadio(CommandString, ByteCount, Echo)
 		System.Threading.Thread.Sleep(300)
 		Me.Cursor = Cursors.Default
 	End Sub

@@ -404,24 +404,24 @@ Partial Friend Class frmMainScrn
     Private Sub FlashFirmware_boot_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FlashFirmware_boot.Click
         'This sub is used to get the file to send to the repeater.
         '------------------------------------------------------------------------
-        Static d As OpenFileDialog = New OpenFileDialog
+        Static FirmwareDialog As OpenFileDialog = New OpenFileDialog
         Dim FileRead As System.IO.StreamReader
-        Dim RadioType As String
+        Dim FileRadioType As String
 
         Me.Cursor = Cursors.Default
         Me.Refresh()
 
-        d.Filter = "Radio Data Files (*.srec)|*.srec"
-        d.FilterIndex = 1
+        FirmwareDialog.Filter = "Radio Data Files (*.srec)|*.srec"
+        FirmwareDialog.FilterIndex = 1
 
-        If d.InitialDirectory = "" Then
-            d.InitialDirectory = Application.StartupPath
+        If FirmwareDialog.InitialDirectory = "" Then
+            FirmwareDialog.InitialDirectory = Application.StartupPath
         End If
 
-        If d.ShowDialog = DialogResult.OK Then
+        If FirmwareDialog.ShowDialog = DialogResult.OK Then
             ' The next open starts in the folder of the chosen file.
-            d.InitialDirectory = System.IO.Path.GetDirectoryName(d.FileName)
-            DiskLayer.FileName = d.FileName
+            FirmwareDialog.InitialDirectory = System.IO.Path.GetDirectoryName(FirmwareDialog.FileName)
+            DiskLayer.FileName = FirmwareDialog.FileName
         Else
             Exit Sub
         End If
@@ -430,10 +430,10 @@ Partial Friend Class frmMainScrn
         FileRead = My.Computer.FileSystem.OpenTextFileReader(DiskLayer.FileName)
         ' Only the first line is checked, and it must match exactly. An empty file gives Nothing,
         ' which also fails.
-        RadioType = FileRead.ReadLine()
+        FileRadioType = FileRead.ReadLine()
         FileRead.Close()
 
-        If RadioType <> "RADIOTYPE=PRINERIO465" Then
+        If FileRadioType <> "RADIOTYPE=PRINERIO465" Then
             MsgBox("This file is not for this radio!")
             Exit Sub
         End If

@@ -8,39 +8,39 @@ Partial Friend Class frmMainScrn
     Private Sub rtbRxCDoff_KeyPress(ByVal sender As Object, _
 ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
 
-        Dim bd1, bd, counter, hexVal As Integer
+        Dim CDHex0, CDHex1, counter, TempVal As Integer
         Dim temp As Double
         Dim MyHex As String
         'Set to be filtered on Carriage Return
         If e.KeyChar = vbCr Then
             ' Val reads digits up to the first character it can't parse, and empty text gives 0.
             ' Writing the parsed value back shows the user what will be sent.
-            hexVal = Val(sender.Text)
+            TempVal = Val(sender.Text)
 
-            sender.Text = hexVal
+            sender.Text = TempVal
             If Types.Range.CompareMinMax(sender) = True Then
                 ' Only -125 to -70 goes on to the radio. Outside that range nothing is stored or
                 ' sent, even if CompareMinMax accepted it.
-                If hexVal > -70 Or hexVal < -125 Then Exit Sub
+                If TempVal > -70 Or TempVal < -125 Then Exit Sub
 
-                Types.RadioData.FreqInfo.RxCDoff = hexVal
-                btCD_CAL_LOW.Text = hexVal
-                MyHex = Microsoft.VisualBasic.Right("0000" + CStr(0 - hexVal * 10), 4)
-                sender.Text = hexVal
+                Types.RadioData.FreqInfo.RxCDoff = TempVal
+                btCD_CAL_LOW.Text = TempVal
+                MyHex = Microsoft.VisualBasic.Right("0000" + CStr(0 - TempVal * 10), 4)
+                sender.Text = TempVal
                 sender.MaxLength = Globals.MyLength
                 sender.Focus()
                 sender.Select(counter, sender.Text.Length)
                 ' Adding 65536 gives the 16-bit two's-complement form of the negative value. For
-                ' example, -90 becomes 65446, so bd = 255 (FF) and bd1 = 166 (A6).
-                temp = hexVal
+                ' example, -90 becomes 65446, so CDHex1 = 255 (FF) and CDHex0 = 166 (A6).
+                temp = TempVal
                 temp += 65536
-                bd = Fix(temp / 256)
-                bd1 = Fix(temp - (bd * 256))
+                CDHex1 = Fix(temp / 256)
+                CDHex0 = Fix(temp - (CDHex1 * 256))
 
                 ' Writes to address 118 with the low byte first, then the high byte, so the
                 ' example is sent as "*020076A6FF".
-                MyHex = "*02" & formattedHexint(118, 4) & formattedHexint(bd1, 2) & formattedHexint(bd, 2)
-                hexVal = Len(MyHex)
+                MyHex = "*02" & formattedHexint(118, 4) & formattedHexint(CDHex0, 2) & formattedHexint(CDHex1, 2)
+                TempVal = Len(MyHex)
                 Dim MyHexCR As String = MyHex + Chr(13)
                 SendCommandToRadio(MyHexCR, 12, Echo)
 
@@ -139,31 +139,31 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
         ByVal e As System.Windows.Forms.KeyPressEventArgs) _
         Handles rtbPowerLevelInc.KeyPress
 
-        Dim hexVal As Integer
+        Dim TempVal As Integer
         Dim MyHex As String
         Dim counter As Integer = 0
 
         'Set to be filtered on Carriage Return
         If e.KeyChar = vbCr Then
-            hexVal = Val(sender.Text)
-            sender.Text = hexVal
+            TempVal = Val(sender.Text)
+            sender.Text = TempVal
             ' 1 to 255 is the range one byte can hold. Empty or zero input is rejected here,
             ' before RadioData changes.
-            If hexVal > 255 Or hexVal < 1 Then
+            If TempVal > 255 Or TempVal < 1 Then
                 Exit Sub
             End If
-            Types.RadioData.FeaturesAndOptions.TX_Power_Increment = hexVal
-            rtbPowerLevelInc.Text = hexVal
+            Types.RadioData.FeaturesAndOptions.TX_Power_Increment = TempVal
+            rtbPowerLevelInc.Text = TempVal
 
-            sender.Text = hexVal
+            sender.Text = TempVal
             sender.MaxLength = Globals.MyLength
             sender.Focus()
             sender.Select(counter, sender.Text.Length)
             ' Address 34 takes a single byte, sent as two hex digits. For example, 10 goes out as
             ' "*0200220A".
             MyHex = "*02" & formattedHexint(34, 4) _
-                & formattedHexint(hexVal, 2)
-            hexVal = Len(MyHex)
+                & formattedHexint(TempVal, 2)
+            TempVal = Len(MyHex)
             Dim MyHexCR As String = MyHex + Chr(13)
             SendCommandToRadio(MyHexCR, 12, Echo)
             Cursor = System.Windows.Forms.Cursors.Default
@@ -217,10 +217,10 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
 
     Private Sub btnRecallAux_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRecallAux.Click
         Dim MyHex As String
-        Dim Quit As Int16
-        ' MsgBox returns 1 for OK. Cancel skips the restore but still runs the cleanup below.
-        Quit = MsgBox("Continuing will reset the radio tuning to factory defaults. Do you wish to continue?", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical, "Reset to factory defaults?")
-        If Quit = 1 Then
+        Dim Resp As Int16
+        ' Cancel skips the restore but still runs the cleanup below.
+        Resp = MsgBox("Continuing will reset the radio tuning to factory defaults. Do you wish to continue?", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical, "Reset to factory defaults?")
+        If Resp = vbOK Then
             MyHex = "*10" & Chr(13)
             SendCommandToRadio(MyHex, 12, Echo)
             ' A reply containing "NO" means the radio refused the restore. Any other reply is

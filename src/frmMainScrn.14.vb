@@ -25,7 +25,7 @@ Partial Friend Class frmMainScrn
     ''' </summary>
     Sub getRadioUsage()
         Dim temp As String, NumMinutes As Double, NumHours As Double, NumDays As Double
-        Dim NumBytes As Integer, Bytesoffset As Integer, Nums As Double
+        Dim OnValue As Integer, OffValue As Integer, Nums As Double
         Dim NumSeconds As Double, tempdata As String
         UpdateMessageStatusBarText("Usage Data", "Reading Repeater")
 
@@ -108,160 +108,160 @@ Partial Friend Class frmMainScrn
         tempdata = Mid(temp, 65, 8)
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Left(tempdata, 4)), 16))
         If Nums > 32767 Then
-            NumBytes = Nums - 65536
-        Else : NumBytes = Nums
+            OnValue = Nums - 65536
+        Else : OnValue = Nums
         End If
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Right(tempdata, 4)), 16))
         If Nums > 32767 Then
-            Bytesoffset = Nums - 65536
-        Else : Bytesoffset = Nums
+            OffValue = Nums - 65536
+        Else : OffValue = Nums
         End If
 
-        lblTempon1.Text = NumBytes
-        lblTempoff1.Text = Bytesoffset
+        lblTempon1.Text = OnValue
+        lblTempoff1.Text = OffValue
         ' The high 16 bits are the transmit-on count and the low 16 bits the transmit-off count,
         ' e.g. 00030001 gives 3 and 1.
         tempdata = Mid(temp, 73, 8)
         Nums = Convert.ToInt32(tempdata, 16)
-        NumBytes = Int(Nums / 65536)
-        Bytesoffset = Int(Nums And 65535)
-        lblTxon1.Text = NumBytes
-        lblTxoff1.Text = Bytesoffset
+        OnValue = Int(Nums / 65536)
+        OffValue = Int(Nums And 65535)
+        lblTxon1.Text = OnValue
+        lblTxoff1.Text = OffValue
         ' Guards the division when both counts are zero.
-        If (NumBytes + Bytesoffset) = 0 Then
+        If (OnValue + OffValue) = 0 Then
             lblPercent1.Text = 0
         Else
             ' Int truncates the share, e.g. 3 on and 1 off gives 75, and 2 on and 1 off gives 66.
-            lblPercent1.Text = Int((NumBytes / (NumBytes + Bytesoffset)) * 100)
+            lblPercent1.Text = Int((OnValue / (OnValue + OffValue)) * 100)
         End If
         tempdata = Mid(temp, 81, 8)
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Left(tempdata, 4)), 16))
         If Nums > 32767 Then
-            NumBytes = Nums - 65536
-        Else : NumBytes = Nums
+            OnValue = Nums - 65536
+        Else : OnValue = Nums
         End If
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Right(tempdata, 4)), 16))
         If Nums > 32767 Then
-            Bytesoffset = Nums - 65536
-        Else : Bytesoffset = Nums
+            OffValue = Nums - 65536
+        Else : OffValue = Nums
         End If
-        lblTempon2.Text = NumBytes
-        lblTempoff2.Text = Bytesoffset
+        lblTempon2.Text = OnValue
+        lblTempoff2.Text = OffValue
         tempdata = Mid(temp, 89, 8)
         Nums = Convert.ToInt32(tempdata, 16)
-        NumBytes = Int(Nums / 65536)
-        Bytesoffset = Int(Nums And 65535)
-        lblTxon2.Text = NumBytes
-        lblTxoff2.Text = Bytesoffset
-        If (NumBytes + Bytesoffset) = 0 Then
+        OnValue = Int(Nums / 65536)
+        OffValue = Int(Nums And 65535)
+        lblTxon2.Text = OnValue
+        lblTxoff2.Text = OffValue
+        If (OnValue + OffValue) = 0 Then
             lblPercent2.Text = 0
         Else
-            lblPercent2.Text = Int((NumBytes / (NumBytes + Bytesoffset)) * 100)
+            lblPercent2.Text = Int((OnValue / (OnValue + OffValue)) * 100)
         End If
 
         tempdata = Mid(temp, 97, 8)
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Left(tempdata, 4)), 16))
         If Nums > 32767 Then
-            NumBytes = Nums - 65536
-        Else : NumBytes = Nums
+            OnValue = Nums - 65536
+        Else : OnValue = Nums
         End If
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Right(tempdata, 4)), 16))
         If Nums > 32767 Then
-            Bytesoffset = Nums - 65536
-        Else : Bytesoffset = Nums
+            OffValue = Nums - 65536
+        Else : OffValue = Nums
         End If
-        lblTempon3.Text = NumBytes
-        lblTempoff3.Text = Bytesoffset
+        lblTempon3.Text = OnValue
+        lblTempoff3.Text = OffValue
         tempdata = Mid(temp, 105, 8)
         Nums = Convert.ToInt32(tempdata, 16)
-        NumBytes = Int(Nums / 65536)
-        Bytesoffset = Int(Nums And 65535)
-        lblTxon3.Text = NumBytes
-        lblTxoff3.Text = Bytesoffset
+        OnValue = Int(Nums / 65536)
+        OffValue = Int(Nums And 65535)
+        lblTxon3.Text = OnValue
+        lblTxoff3.Text = OffValue
 
-        If (NumBytes + Bytesoffset) = 0 Then
+        If (OnValue + OffValue) = 0 Then
             lblPercent3.Text = 0
         Else
-            lblPercent3.Text = Int((NumBytes / (NumBytes + Bytesoffset)) * 100)
+            lblPercent3.Text = Int((OnValue / (OnValue + OffValue)) * 100)
         End If
 
         tempdata = Mid(temp, 113, 8)
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Left(tempdata, 4)), 16))
         If Nums > 32767 Then
-            NumBytes = Nums - 65536
-        Else : NumBytes = Nums
+            OnValue = Nums - 65536
+        Else : OnValue = Nums
         End If
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Right(tempdata, 4)), 16))
         If Nums > 32767 Then
-            Bytesoffset = Nums - 65536
-        Else : Bytesoffset = Nums
+            OffValue = Nums - 65536
+        Else : OffValue = Nums
         End If
-        lblTempon4.Text = NumBytes
-        lblTempoff4.Text = Bytesoffset
+        lblTempon4.Text = OnValue
+        lblTempoff4.Text = OffValue
         tempdata = Mid(temp, 121, 8)
         Nums = Convert.ToInt32(tempdata, 16)
-        NumBytes = Int(Nums / 65536)
-        Bytesoffset = Int(Nums And 65535)
-        lblTxon4.Text = NumBytes
-        lblTxoff4.Text = Bytesoffset
+        OnValue = Int(Nums / 65536)
+        OffValue = Int(Nums And 65535)
+        lblTxon4.Text = OnValue
+        lblTxoff4.Text = OffValue
 
-        If (NumBytes + Bytesoffset) = 0 Then
+        If (OnValue + OffValue) = 0 Then
             lblPercent4.Text = 0
         Else
-            lblPercent4.Text = Int((NumBytes / (NumBytes + Bytesoffset)) * 100)
+            lblPercent4.Text = Int((OnValue / (OnValue + OffValue)) * 100)
         End If
 
         tempdata = Mid(temp, 129, 8)
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Left(tempdata, 4)), 16))
         If Nums > 32767 Then
-            NumBytes = Nums - 65536
-        Else : NumBytes = Nums
+            OnValue = Nums - 65536
+        Else : OnValue = Nums
         End If
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Right(tempdata, 4)), 16))
         If Nums > 32767 Then
-            Bytesoffset = Nums - 65536
-        Else : Bytesoffset = Nums
+            OffValue = Nums - 65536
+        Else : OffValue = Nums
         End If
-        lblTempon5.Text = NumBytes
-        lblTempoff5.Text = Bytesoffset
+        lblTempon5.Text = OnValue
+        lblTempoff5.Text = OffValue
         tempdata = Mid(temp, 137, 8)
         Nums = Convert.ToInt32(tempdata, 16)
-        NumBytes = Int(Nums / 65536)
-        Bytesoffset = Int(Nums And 65535)
-        lblTxon5.Text = NumBytes
-        lblTxoff5.Text = Bytesoffset
+        OnValue = Int(Nums / 65536)
+        OffValue = Int(Nums And 65535)
+        lblTxon5.Text = OnValue
+        lblTxoff5.Text = OffValue
 
-        If (NumBytes + Bytesoffset) = 0 Then
+        If (OnValue + OffValue) = 0 Then
             lblPercent5.Text = 0
         Else
-            lblPercent5.Text = Int((NumBytes / (NumBytes + Bytesoffset)) * 100)
+            lblPercent5.Text = Int((OnValue / (OnValue + OffValue)) * 100)
         End If
 
         tempdata = Mid(temp, 145, 8)
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Left(tempdata, 4)), 16))
         If Nums > 32767 Then
-            NumBytes = Nums - 65536
-        Else : NumBytes = Nums
+            OnValue = Nums - 65536
+        Else : OnValue = Nums
         End If
         Nums = Int(Convert.ToInt32((Microsoft.VisualBasic.Right(tempdata, 4)), 16))
         If Nums > 32767 Then
-            Bytesoffset = Nums - 65536
-        Else : Bytesoffset = Nums
+            OffValue = Nums - 65536
+        Else : OffValue = Nums
         End If
-        lblTempon6.Text = NumBytes
-        lblTempoff6.Text = Bytesoffset
+        lblTempon6.Text = OnValue
+        lblTempoff6.Text = OffValue
         tempdata = Mid(temp, 153, 8)
         Nums = Convert.ToInt32(tempdata, 16)
-        NumBytes = Int(Nums / 65536)
-        Bytesoffset = Int(Nums And 65535)
-        lblTxon6.Text = NumBytes
-        lblTxoff6.Text = Bytesoffset
+        OnValue = Int(Nums / 65536)
+        OffValue = Int(Nums And 65535)
+        lblTxon6.Text = OnValue
+        lblTxoff6.Text = OffValue
 
 
-        If (NumBytes + Bytesoffset) = 0 Then
+        If (OnValue + OffValue) = 0 Then
             lblPercent6.Text = 0
         Else
-            lblPercent6.Text = Int((NumBytes / (NumBytes + Bytesoffset)) * 100)
+            lblPercent6.Text = Int((OnValue / (OnValue + OffValue)) * 100)
         End If
 
         ' This label is shown only once every field above has been parsed.

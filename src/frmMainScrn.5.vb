@@ -512,8 +512,8 @@ ErrHandler:
         Cursor = Cursors.WaitCursor
         Me.Refresh()
 
-        Dim FileVersion As Single
-        Dim Rev As Byte
+        Dim Rev As Single
+        Dim RType As Byte
         Dim MemoryMapID As Short
 
         ' Sanity Check.  Do we really have a radio?
@@ -524,7 +524,7 @@ ErrHandler:
         If InStr(Echo, "?") = 0 Then
             Cursor = Cursors.Default
             MsgBox("App ping failed")
-        ElseIf Not ListenForModelND(Rev, Model, FileVersion, MemoryMapID) Then
+        ElseIf Not ListenForModelND(RType, Model, Rev, MemoryMapID) Then
             Cursor = Cursors.Default
             Beep()
             MsgBox("Repeater is not detected!", MsgBoxStyle.Critical, "No Repeater!")
@@ -536,7 +536,7 @@ ErrHandler:
             ' The form is taller while the status frame shows and is restored to 540 afterwards.
             Me.Height = 600
             ' Writes RadioData as last committed; this handler does not call CommitMainData.
-            Call ProgramRadio(RadioData, Rev, Model, FileVersion, MemoryMapID)
+            Call ProgramRadio(RadioData, RType, Model, Rev, MemoryMapID)
             FrameStatus.Visible = False
             Me.Height = 540
             ' Sent only after ProgramRadio returns.

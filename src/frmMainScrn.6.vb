@@ -131,21 +131,21 @@ Partial Friend Class frmMainScrn
         TxtFirmwareVersion.Text = RadioData.ProductID.FirmwareVersion
 
         'date code
-        Dim day As Integer
+        Dim week As Integer
         Dim year As Integer
         ' Weeks start on Monday, and week 1 is the first week with four days in the new year. Both
         ' values come from today's date, not from the radio.
-        day = DatePart(DateInterval.WeekOfYear, Date.Today, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
+        week = DatePart(DateInterval.WeekOfYear, Date.Today, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
         ' DatePart Year gives the calendar year. In the first days of January the week above is
         ' the last week of the year before, so that year is taken.
         year = DatePart(DateInterval.Year, Date.Today, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
-        If day > 50 And Date.Today.Month = 1 Then year -= 1
+        If week > 50 And Date.Today.Month = 1 Then year -= 1
 
         'Year
         rtbYear.Text = year.ToString
 
         'Week of Year
-        rtbWeek.Text = Format(day, "0#")
+        rtbWeek.Text = Format(week, "0#")
 
 
         '----------------------- Carrier Detect ------------------------
@@ -489,21 +489,22 @@ Partial Friend Class frmMainScrn
         lblSUM_FCCID.Text = " AIERIT44-465"
         lblICID.Text = " 1084A-RIT44465"
 
-        Dim Year1 As String
-        Dim Month As String
+        Dim Month1 As String
         Dim Day1 As String
+        Dim Year1 As String
         Dim work1 As Double
         Dim work2 As Integer
-        ' EEDLFW is split as Y * 1,000,000 + M * 10,000 + D. For example, 12030004 gives 12, then
-        ' remainder 30004 gives month 3 and day 4, shown as "12/3/4". Nothing is zero-padded.
+        ' EEDLFW is split as M * 1,000,000 + D * 10,000 + Y, the form RadioDataToOutbuf writes. For
+        ' example, 12042026 gives month 12, then remainder 42026 gives day 4 and year 2026, shown
+        ' as "12/4/2026". Nothing is zero-padded.
         work1 = Int(RadioData.Hidden.EEDLFW / 1000000)
-        Year1 = work1.ToString
-        work2 = RadioData.Hidden.EEDLFW - (CDbl(Year1) * 1000000)
+        Month1 = work1.ToString
+        work2 = RadioData.Hidden.EEDLFW - (CDbl(Month1) * 1000000)
         work1 = Int(work2 / 10000)
-        Month = work1.ToString
-        work1 = work2 - (CDbl(Month) * 10000)
         Day1 = work1.ToString
-        lblSUM_DateLastProgrammed.Text = Year1 & "/" & Month & "/" & Day1
+        work1 = work2 - (CDbl(Day1) * 10000)
+        Year1 = work1.ToString
+        lblSUM_DateLastProgrammed.Text = Month1 & "/" & Day1 & "/" & Year1
 
 
         'Model Name  i.e. RIii

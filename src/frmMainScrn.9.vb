@@ -30,7 +30,7 @@ Partial Friend Class frmMainScrn
 	''' </summary>
 	Sub EnterFreq(ByRef KeyAscii As Object, ByRef TxOrRx As Object, ByRef CurText As RichTextBox)
 
-		Dim cNewFrequency As String : Dim [cByte] As String
+		Dim cNewFrequency As String : Dim cCharacter As String
 		Dim iFreq As Double : Dim i As Integer : Dim lFreq As Long : Dim sFreq As String
 		Select Case KeyAscii
 			Case 8  ' Allow BackSpace.
@@ -46,8 +46,8 @@ Partial Friend Class frmMainScrn
 
 				' Any "-" in the text becomes "0" before validation.
 				For i = 1 To Len(CurText.Text)
-					[cByte] = Mid(CurText.Text, i, 1)
-					If [cByte] = "-" Then cNewFrequency = cNewFrequency & "0" Else cNewFrequency = cNewFrequency & [cByte]
+					cCharacter = Mid(CurText.Text, i, 1)
+					If cCharacter = "-" Then cNewFrequency = cNewFrequency & "0" Else cNewFrequency = cNewFrequency & cCharacter
 				Next i
 
 				'Must be numeric and between RADFRQL and RADFRQH.
@@ -227,16 +227,16 @@ Partial Friend Class frmMainScrn
 	cmbRX_RAN_0.Leave, cmbRX_RAN_1.Leave, cmbRX_RAN_2.Leave, cmbRX_RAN_3.Leave, cmbRX_RAN_4.Leave, _
 	cmbRX_RAN_5.Leave, cmbRX_RAN_6.Leave, cmbRX_RAN_7.Leave, cmbRX_RAN_8.Leave, cmbRX_RAN_9.Leave
 
-		Dim foo As String : Dim i As Integer : Dim s As String
+		Dim typed As String : Dim i As Integer : Dim s As String
 
-		foo = sender.Text
+		typed = sender.Text
 
-		i = sender.FindString(foo)
+		i = sender.FindString(typed)
 
 		If i > -1 Then
 			s = sender.Items(i).ToString
 			sender.SelectedIndex = i
-			sender.SelectionStart = foo.Length
+			sender.SelectionStart = typed.Length
 			sender.SelectionLength = s.Length
 		End If
 
