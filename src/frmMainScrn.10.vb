@@ -233,7 +233,7 @@ Partial Class frmMainScrn
             CommandString = "*1700"
             ByteCount = 12
             SendCommandToRadio(CommandString, ByteCount, Echo)
-            Thread.Sleep(300)           '''  no CTCSS
+            Threading.Thread.Sleep(300)           '''  no CTCSS
 
             If Not NXDN1031_flag Then
                 CommandString = "*9802"
@@ -306,7 +306,7 @@ Partial Class frmMainScrn
             CommandString = "*1700"
             ByteCount = 12
             SendCommandToRadio(CommandString, ByteCount, Echo)
-            Thread.Sleep(300)           '''  no CTCSS
+            Threading.Thread.Sleep(300)           '''  no CTCSS
 
             If Not NXDN1031_flag Then
                 CommandString = "*9805"
@@ -378,7 +378,7 @@ Partial Class frmMainScrn
         End If
         ' This delay also runs when the option is cleared, and the wait cursor is reset even if it
         ' was never set.
-        Thread.Sleep(300)
+        Threading.Thread.Sleep(300)
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -409,7 +409,7 @@ Partial Class frmMainScrn
         Else
             gbLowPwrTblPot.Enabled = False
         End If
-        Thread.Sleep(300)
+        Threading.Thread.Sleep(300)
         Me.Cursor = Cursors.Default
 
     End Sub
@@ -449,7 +449,7 @@ Partial Class frmMainScrn
             ByteCount = 12
             SendCommandToRadio(CommandString, ByteCount, Echo)
 
-            Thread.Sleep(300)
+            Threading.Thread.Sleep(300)
             Resp = CInt(Types.RadioData.FreqInfo.AutoDevHigh)
             CommandString = "*29" + formattedHexint(CInt(Resp), 2)
             ByteCount = 12
@@ -499,7 +499,7 @@ Partial Class frmMainScrn
             ByteCount = 12
             SendCommandToRadio(CommandString, ByteCount, Echo)
 
-            Thread.Sleep(300)
+            Threading.Thread.Sleep(300)
             Resp = CInt(Types.RadioData.FreqInfo.AutoBalHigh)
             CommandString = "*26" + formattedHexint(CInt(Resp), 2)
             ByteCount = 12
@@ -543,7 +543,7 @@ Partial Class frmMainScrn
             ByteCount = 12
             SendCommandToRadio(CommandString, ByteCount, Echo)
 
-            Thread.Sleep(300)
+            Threading.Thread.Sleep(300)
             Resp = CInt(Types.RadioData.FreqInfo.AutoDevLow)
             CommandString = "*27" + formattedHexint(CInt(Resp), 2)
             ByteCount = 12
@@ -586,7 +586,7 @@ Partial Class frmMainScrn
             ByteCount = 12
             SendCommandToRadio(CommandString, ByteCount, Echo)
 
-            Thread.Sleep(300)
+            Threading.Thread.Sleep(300)
             Resp = CInt(Types.RadioData.FreqInfo.AutoBalLow)
             CommandString = "*24" + formattedHexint(CInt(Resp), 2)
             ByteCount = 12

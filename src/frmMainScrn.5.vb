@@ -135,8 +135,8 @@ Partial Friend Class frmMainScrn
     Public Sub StartThread()
         Dim USBCheck As New DetectUSB
         AddHandler USBCheck.FoundUSB, AddressOf FoundUSBEventHandler
-        Thread = New Threading.Thread(AddressOf USBCheck.FindPorts)
-        Thread.Start()
+        USBThread = New Threading.Thread(AddressOf USBCheck.FindPorts)
+        USBThread.Start()
     End Sub
     Public Sub FoundUSBEventHandler()
         EnableMenus_wComm()
@@ -201,7 +201,7 @@ Partial Friend Class frmMainScrn
         End If
 
         ' Reached when the port was closed or reopened without error. Each call creates a new
-        ' DetectUSB and replaces Thread.
+        ' DetectUSB and replaces USBThread.
         StartThread()
 
     End Function

@@ -128,11 +128,10 @@ Partial Friend Class frmMainScrn
     Friend WithEvents rtbAFreqLow As System.Windows.Forms.RichTextBox
 
     ''' <summary>
-    ''' Dim at class level makes this field Private. Within this class the bare name Thread refers
-    ''' to this field, not the type, which is why the type is written as Threading.Thread. Only one
-    ''' thread reference is kept, so assigning a new thread drops the reference to the previous one.
+    ''' The thread that searches for the repeater's port. Only one thread reference is kept, so
+    ''' assigning a new thread drops the reference to the previous one.
     ''' </summary>
-    Dim Thread As Threading.Thread
+    Dim USBThread As Threading.Thread
 
     ''' <summary>
     ''' The "A" alias binds the ANSI entry point, so every string is converted to the system code
