@@ -36,8 +36,6 @@ Module Comm
     ''' offers a re-flash, and the function returns False whether or not one is started.
     ''' </summary>
     Function PingRadio() As Boolean
-        Dim Tries As Int16
-        Tries = 0
         PingRadio = False
         Dim StartCheckTime As Single
         StartCheckTime = Timer
@@ -83,8 +81,6 @@ Module Comm
 
         ' First, identify model type using mem map id
         Echo = ""
-        Dim loc As Int32
-        loc = &H1E2
         SendCommandToRadio("*08", 247, Echo)  ' get entire ID mem map
         If Len(Echo) < 247 Then
             ListenForModel = False
@@ -96,12 +92,10 @@ Module Comm
             inbuf(i) = Asc(Mid(Echo, i + 7, 1))
         Next
         RType = 21
-        Dim returnStatus As Int32 = 0
 
         frmMainScrn.ProgressBar.Value = 100
         Sleep(300)
         SendChar("*07", 26, 500, Echo)
-        i = Len(Echo)
         ' True is returned whenever the model reply is long enough, even when the name is
         ' Unrecognized.
         If Len(Echo) > 17 Then
@@ -272,9 +266,6 @@ Module Comm
             ' 97.9, shown as 97.
             iPercent = Int(outBufCtr / (TotalSize + 5) * 100)
             frmMainScrn.ProgressBar.Value = iPercent
-            If iPercent > 50 And iPercent < 75 Then
-                iPercent = iPercent
-            End If
         Loop While outBufCtr < TotalSize
 
         ' A carriage return closes the transfer.
@@ -376,13 +367,10 @@ lblconfig:
     ''' only when the password is refused.
     ''' </summary>
     Function InBuftoRadioData(ByRef crd As t_Radio, ByRef inbuf() As Byte) As Boolean
-        Dim Temp(8) As Byte
         Dim temp1, temp2, i, tttt As Int32
         Dim temp16 As Single
         Dim retval As Boolean = True
         reading = True
-
-        InBuftoRadioData = False
 
         Try
             crd.FeaturesAndOptions.stFlags = inbuf(0)
@@ -737,11 +725,7 @@ lblconfig:
             MsgBox("Location ""E6 - EC"" Corrupt", MsgBoxStyle.Information)
         End Try
 
-        If retval = True Then
-            Return True
-        Else
-            Return False
-        End If
+        Return retval
     End Function
 
     ''' <summary>
@@ -1184,8 +1168,7 @@ lblconfig:
 lblcont:
         frmMainScrn.SerialPort1.DiscardInBuffer()
         frmMainScrn.SerialPort1.DiscardOutBuffer()
-        Dim mystr As String = Out
-        frmMainScrn.SerialPort1.Write(mystr)
+        frmMainScrn.SerialPort1.Write(Out)
         Temp1 = Timer
         Do
             Available = frmMainScrn.SerialPort1.BytesToRead

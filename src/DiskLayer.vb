@@ -35,7 +35,6 @@ Module DiskLayer
             OpenFileDialog1.InitialDirectory = Application.StartupPath
         End If
         OpenFileDialog1.InitialDirectory = SaveFileDialog1.InitialDirectory
-        SaveFileDialog1.InitialDirectory = SaveFileDialog1.InitialDirectory
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
 
 
@@ -101,7 +100,6 @@ Module DiskLayer
     Public Function readRadioData() As Boolean
         Dim magicHeader(&H30) As Byte
         Dim i As Integer
-        Dim ValueTemp As Boolean
         FileCancel = False
 
         If frmMainScrn.cbCCmode.Checked = True Then
@@ -163,8 +161,7 @@ Module DiskLayer
                     If frmMainScrn.cbCCmode.Checked = True Then
                         inbuf(i) = inbuffer(i)
                     Else
-                        ValueTemp = CheckImportValue(i)
-                        If ValueTemp Then
+                        If CheckImportValue(i) Then
                             inbuf(i) = inbuffer(i)
                         End If
                     End If

@@ -4,12 +4,6 @@ Imports CYMEREX.Utils
 Partial Class frmMainScrn
     Inherits System.Windows.Forms.Form
 
-#Region "properties"
-    Private d As System.Windows.Forms.OpenFileDialog
-    Private f As String
-
-#End Region
-
 #Region "Methods"
 
 #Region "Common"
@@ -203,7 +197,7 @@ Partial Class frmMainScrn
     ''' stored custom deviation and balance.
     ''' </summary>
     Private Sub rbCustomBal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCustomBal.CheckedChanged
-        Dim CommandString As String, Count As Int32, Resp As Int32, ByteCount As Int16
+        Dim CommandString As String, Resp As Int32, ByteCount As Int16
 
         If rbCustomBal.Checked Then
 
@@ -279,7 +273,7 @@ Partial Class frmMainScrn
     Private Sub rbCustomDev_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCustomDev.CheckedChanged
         ' No prompt and no radio traffic while the form is initializing.
         If Initializing Then Return
-        Dim CommandString As String, Count As Int32, Resp As Int32, ByteCount As Int16
+        Dim CommandString As String, Resp As Int32, ByteCount As Int16
 
         If rbCustomDev.Checked Then
 
@@ -383,7 +377,7 @@ Partial Class frmMainScrn
     End Sub
 
     Private Sub rbLowPower_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbLowPower.CheckedChanged
-        Dim CommandString As String, Count As Int32, Resp As Int32, ByteCount As Int16
+        Dim CommandString As String, ByteCount As Int16
 
         If rbLowPower.Checked Then
             Me.Cursor = Cursors.WaitCursor
@@ -418,7 +412,7 @@ Partial Class frmMainScrn
     ''' Upper auto deviation: tone setup, then channel 05, then the stored AutoDevHigh value as *29.
     ''' </summary>
     Private Sub rbAutoDevU_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAutoDevU1.CheckedChanged
-        Dim CommandString As String, Count As Int32, Resp As Int32, ByteCount As Int16
+        Dim CommandString As String, Resp As Int32, ByteCount As Int16
 
         ' While btnTransmit is red it is clicked once before the tone and channel commands are
         ' sent.
@@ -469,7 +463,7 @@ Partial Class frmMainScrn
     ''' *26. It is also called directly by the custom prompts.
     ''' </summary>
     Private Sub rbAutoBalU_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAutoBalU1.CheckedChanged
-        Dim CommandString As String, Count As Int32, Resp As Int32, ByteCount As Int16
+        Dim CommandString As String, Resp As Int32, ByteCount As Int16
 
         ' No radio traffic while reading; the cursor is not changed either.
         If reading Then Return
@@ -518,7 +512,7 @@ Partial Class frmMainScrn
     ''' Lower auto deviation uses channel 04, sends AutoDevLow as *27, and shows RADFRQL.
     ''' </summary>
     Private Sub rbAutoDevL_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAutoDevL1.CheckedChanged
-        Dim CommandString As String, Count As Int32, Resp As Int32, ByteCount As Int16
+        Dim CommandString As String, Resp As Int32, ByteCount As Int16
 
         If btnTransmit.BackColor = Color.Red Then btnTransmit.PerformClick()
         If sender.Checked() Then
@@ -561,7 +555,7 @@ Partial Class frmMainScrn
     ''' Lower auto balance uses channel 04, sends AutoBalLow as *24, and shows RADFRQL.
     ''' </summary>
     Private Sub rbAutoBalL_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAutoBalL1.CheckedChanged
-        Dim CommandString As String, Count As Int32, Resp As Int32, ByteCount As Int16
+        Dim CommandString As String, Resp As Int32, ByteCount As Int16
 
         If btnTransmit.BackColor = Color.Red Then btnTransmit.PerformClick()
         If sender.Checked() Then

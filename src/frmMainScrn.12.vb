@@ -320,7 +320,7 @@ Partial Friend Class frmMainScrn
             ' Each label's AccessibleDescription holds its prefix text. Only the TX frequency is
             ' shown for the CW ID level.
             lblTXFrequency.Text = lblTXFrequency.AccessibleDescription & rtbTxFreq.Text & " MHz"
-            lblRXFreqTrim.Text = lblRXFreqTrim.AccessibleDescription & rtbRxFreq.Text.ToString & " MHz"
+            lblRXFreqTrim.Text = lblRXFreqTrim.AccessibleDescription & rtbRxFreq.Text & " MHz"
             lblTXFrequency.Visible = True
             lblRXFreqTrim.Visible = False
 
@@ -364,7 +364,6 @@ Partial Friend Class frmMainScrn
         ' accepted range of -125..-70 gives 700..1250, always four digits.
         sCommand = "*44" & formattedString(CStr(Math.Abs(value * 10)), 4) & vbCr
         Comm.SendCommandToRadio(sCommand, 18, Comm.Echo)
-        value = Len(Echo)
         ' Characters 15-18 of the reply hold the ADC counts in hex.
         value = hex2numDbl(Mid(Echo, 15, 4))
         Types.RadioData.FreqInfo.CdhighAdcCounts = value
@@ -389,7 +388,6 @@ Partial Friend Class frmMainScrn
 
         sCommand = "*45" & formattedString(CStr(Math.Abs(value * 10)), 4) & vbCr 'value has to times 10 this way to get ***.* turned into #### which is why two characters are stripped off of the command line. ex 65.4 turns into ****654
         Comm.SendCommandToRadio(sCommand, 18, Comm.Echo)
-        value = Len(Echo)
         ' Characters 15-18 of the reply hold the ADC counts in hex.
         value = hex2numDbl(Mid(Echo, 15, 4))
         Types.RadioData.FreqInfo.CdLowAdcCounts = value
@@ -560,7 +558,6 @@ Partial Friend Class frmMainScrn
         sCommand = sCommand & Chr(13)
         iCommandLength = 58
         SendCommandToRadio(sCommand, iCommandLength, Echo)
-        i = Len(Echo)
     End Sub
 
 #End Region
@@ -577,7 +574,6 @@ Partial Friend Class frmMainScrn
         Dim CDHex1 As Integer
         Dim sCommand As String
         Dim HexString As String
-        Dim finalCommandLength As Integer
         Dim start As Integer 'Holder location for where selection begins
 
         start = 0
@@ -611,7 +607,6 @@ Partial Friend Class frmMainScrn
 
                 ' The low byte is written before the high byte, at address 122.
                 cmdChar = "*02" & formattedHexint(122, 4) & formattedHexint(CDHex0, 2) & formattedHexint(CDHex1, 2)
-                finalCommandLength = Len(cmdChar)
 
                 sCommand = cmdChar & Chr(13)
                 Comm.SendCommandToRadio(sCommand, 12, Comm.Echo)

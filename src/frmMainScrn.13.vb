@@ -40,7 +40,6 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
                 ' Writes to address 118 with the low byte first, then the high byte, so the
                 ' example is sent as "*020076A6FF".
                 MyHex = "*02" & formattedHexint(118, 4) & formattedHexint(CDHex0, 2) & formattedHexint(CDHex1, 2)
-                TempVal = Len(MyHex)
                 Dim MyHexCR As String = MyHex + Chr(13)
                 SendCommandToRadio(MyHexCR, 12, Echo)
 
@@ -163,7 +162,6 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
             ' "*0200220A".
             MyHex = "*02" & formattedHexint(34, 4) _
                 & formattedHexint(TempVal, 2)
-            TempVal = Len(MyHex)
             Dim MyHexCR As String = MyHex + Chr(13)
             SendCommandToRadio(MyHexCR, 12, Echo)
             Cursor = System.Windows.Forms.Cursors.Default
@@ -199,7 +197,6 @@ ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles rtbRxCDoff.KeyPress
             MyHex = MyHex & Microsoft.VisualBasic.Right("00" & Trim(Hex(Asc(Mid(MyValue, cnt, 1)))), 2)
         Next
         SendCommandToRadio(MyHex & Chr(13), 58, Echo)
-        cnt = Len(Echo)
     End Sub
 
     Private Sub btnProgAT25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProgAT25.Click

@@ -34,7 +34,6 @@ Partial Friend Class frmMainScrn
         SendCommandToRadio("U", 164, Echo)
         Echo = RTrim(Echo)
         Echo = Microsoft.VisualBasic.LTrim(Echo)
-        Nums = Len(Echo)
         ' A reply shorter than 164 characters after trimming blanks only the counter labels. The
         ' temperature and transmit labels keep their earlier values.
         If Len(Echo) < 164 Then

@@ -31,7 +31,7 @@ Partial Friend Class frmMainScrn
 	Sub EnterFreq(ByRef KeyAscii As Object, ByRef TxOrRx As Object, ByRef CurText As RichTextBox)
 
 		Dim cNewFrequency As String : Dim cCharacter As String
-		Dim iFreq As Double : Dim i As Integer : Dim lFreq As Long : Dim sFreq As String
+		Dim i As Integer : Dim sFreq As String
 		Select Case KeyAscii
 			Case 8  ' Allow BackSpace.
 			Case 43  ' Allow '+'.
