@@ -308,11 +308,10 @@ Partial Friend Class frmMainScrn
     Private Sub Terminal_Mode_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Terminal_Mode.Click
         ' Opens the port first so both the terminal and the timer have a link to use.
         If SerialPort1.IsOpen = False Then SetSerialPort()
-        ' In Visual Basic a checked Boolean compares equal to -1, so this branch leaves terminal
-        ' mode.
-        If Terminal_Mode.Checked = -1 Then
-            In_Terminal_Mode = 0
-            Terminal_Mode.Checked = 0
+        ' A checked item means terminal mode is on, so this branch leaves it.
+        If Terminal_Mode.Checked Then
+            In_Terminal_Mode = False
+            Terminal_Mode.Checked = False
             tsmOpenFile.Enabled = True 'file
             tsmSaveFile.Enabled = True 'file
             tsmPageSetup.Enabled = True 'file
@@ -323,14 +322,14 @@ Partial Friend Class frmMainScrn
             tsmChangePassword.Enabled = True
             tsmUpgradeFirmware.Enabled = True
             tcMain.SelectedIndex = 0
-            pnlTerminal.Visible = 0
-            tcMain.Visible = 1
+            pnlTerminal.Visible = False
+            tcMain.Visible = True
             ' The timer polls the port only while terminal mode is on.
-            Timer1.Enabled = 0
+            Timer1.Enabled = False
         Else
-            In_Terminal_Mode = 1
+            In_Terminal_Mode = True
             rtbTerm.Text = ""
-            Terminal_Mode.Checked = 1
+            Terminal_Mode.Checked = True
             tsmOpenFile.Enabled = False
             tsmSaveFile.Enabled = False
             tsmPageSetup.Enabled = False
@@ -340,9 +339,9 @@ Partial Friend Class frmMainScrn
             tsmProgram_Repeater.Enabled = False
             tsmChangePassword.Enabled = False
             tsmUpgradeFirmware.Enabled = False
-            Timer1.Enabled = 1
-            tcMain.Visible = 0
-            pnlTerminal.Visible = 1
+            Timer1.Enabled = True
+            tcMain.Visible = False
+            pnlTerminal.Visible = True
             Timer1.Enabled = True
             ' elapsedTime counts timer ticks with no incoming data. It restarts from 0 on entry.
             elapsedTime = 0
@@ -418,24 +417,24 @@ Partial Friend Class frmMainScrn
     End Sub
     Sub NormalizeAlignmentButtons()
 
-        rbAutoDevU1.Checked = 0
-        rbAutoDevL1.Checked = 0
+        rbAutoDevU1.Checked = False
+        rbAutoDevL1.Checked = False
 
-        rbAutoBalU1.Checked = 0
+        rbAutoBalU1.Checked = False
 
-        rbAutoBalL1.Checked = 0
+        rbAutoBalL1.Checked = False
 
-        rbCustomBal.Checked = 0
+        rbCustomBal.Checked = False
 
-        gbADEVH1.Enabled = 0
-        gbABALH1.Enabled = 0
-        gbADEVL1.Enabled = 0
-        gbABALL1.Enabled = 0
-        gbCustomBal.Enabled = 0
+        gbADEVH1.Enabled = False
+        gbABALH1.Enabled = False
+        gbADEVL1.Enabled = False
+        gbABALL1.Enabled = False
+        gbCustomBal.Enabled = False
 
         ' Every alignment choice is cleared and its group disabled. NXDN is left as the selected
         ' mode.
-        rbNXDN.Checked = 1
+        rbNXDN.Checked = True
         NXDN1031_flag = False
 
     End Sub
