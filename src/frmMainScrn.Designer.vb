@@ -976,12 +976,12 @@ Partial Class frmMainScrn
         Me.cmbTX_RAN_9.Location = New System.Drawing.Point(120, 286)
         Me.cmbTX_RAN_9.Name = "cmbTX_RAN_9"
         Me.cmbTX_RAN_9.Size = New System.Drawing.Size(62, 23)
-        Call InitializeComponentPart2()
-        Call InitializeComponentPart3()
-        Call InitializeComponentPart4()
-        Call InitializeComponentPart5()
-        Call InitializeComponentPart6()
-        Call InitializeComponentPart7()
+        Call InitializeMainTab()
+        Call InitializeAlignmentTab()
+        Call InitializeDebugTab()
+        Call InitializeUsageTab()
+        Call InitializeSummaryTab()
+        Call InitializeTerminalAndForm()
     End Sub
 #End Region
 End Class

@@ -5,7 +5,7 @@ Partial Class frmMainScrn
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeUsageTab()
         Me.lblPercent1.Size = New System.Drawing.Size(14, 15)
         Me.lblPercent1.TabIndex = 35
         Me.lblPercent1.Text = "0"

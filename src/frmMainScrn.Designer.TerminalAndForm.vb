@@ -5,7 +5,7 @@ Partial Class frmMainScrn
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeTerminalAndForm()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainScrn))
         '
         'lblSUM_AutoDevHigh2
