@@ -367,7 +367,7 @@ lblconfig:
     ''' only when the password is refused.
     ''' </summary>
     Function InBuftoRadioData(ByRef crd As t_Radio, ByRef inbuf() As Byte) As Boolean
-        Dim temp1, temp2, i, tttt As Int32
+        Dim temp1, temp2, i, value As Int32
         Dim temp16 As Single
         Dim retval As Boolean = True
         reading = True
@@ -422,11 +422,11 @@ lblconfig:
             crd.FreqInfo.AutoBalLow = inbuf(30)
             crd.FreqInfo.AutoBalHigh = inbuf(32)
 
-            tttt = inbuf(34)
-            crd.FeaturesAndOptions.TX_Power_Increment = tttt
+            value = inbuf(34)
+            crd.FeaturesAndOptions.TX_Power_Increment = value
 
-            tttt = inbuf(35)
-            crd.FeaturesAndOptions.Low_TX_Power = tttt
+            value = inbuf(35)
+            crd.FeaturesAndOptions.Low_TX_Power = value
 
             crd.FreqInfo.AutoDevLow = inbuf(38)
             crd.FreqInfo.AutoDevHigh = inbuf(40)
@@ -517,8 +517,8 @@ lblconfig:
             temp1 = inbuf(118)
             ' The value is held as a negative count in 16 bits. Raw 0xFF9C (65436) gives 65436 -
             ' 65536 = -100, and RadioDataToOutbuf adds 65536 back.
-            tttt = 256 * 256 - (temp2 + temp1)
-            crd.FreqInfo.RxCDoff = -tttt
+            value = 256 * 256 - (temp2 + temp1)
+            crd.FreqInfo.RxCDoff = -value
 
             temp2 = inbuf(121) * 256
             temp1 = inbuf(120)
@@ -537,8 +537,8 @@ lblconfig:
 
             temp2 = inbuf(123) * 256
             temp1 = inbuf(122)
-            tttt = 256 * 256 - (temp2 + temp1)
-            crd.FreqInfo.RxCDon = -tttt
+            value = 256 * 256 - (temp2 + temp1)
+            crd.FreqInfo.RxCDon = -value
 
             temp2 = inbuf(125) * 256
             temp1 = inbuf(124)
@@ -584,15 +584,15 @@ lblconfig:
 
             temp2 = inbuf(163) * 256
             temp1 = inbuf(162)
-            tttt = 256 * 256 - (temp2 + temp1)
+            value = 256 * 256 - (temp2 + temp1)
             ' The stored word is read as raw - 65536 and then divided by 10, so raw 65436 gives
             ' -10. Raw 0 gives -6553.6, so this value is never 0.
-            crd.FreqInfo.Ch0CarrierDetectOn = (-tttt / 10) 'Hz
+            crd.FreqInfo.Ch0CarrierDetectOn = (-value / 10) 'Hz
 
             temp2 = inbuf(165) * 256
             temp1 = inbuf(164)
-            tttt = 256 * 256 - (temp2 + temp1)
-            crd.FreqInfo.Ch0CarrierDetectOff = (-tttt / 10) 'Hz
+            value = 256 * 256 - (temp2 + temp1)
+            crd.FreqInfo.Ch0CarrierDetectOff = (-value / 10) 'Hz
         Catch ex As Exception
             MsgBox("Location ""86 - A7"" Corrupt", MsgBoxStyle.Information)
         End Try

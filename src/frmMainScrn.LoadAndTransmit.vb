@@ -7,8 +7,6 @@ Partial Class frmMainScrn
     Inherits System.Windows.Forms.Form
 
     Private Sub FrmMainScrn_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim dinfo As DirectoryInfo
-
         If Not debugEn Then
             ' Removing the tab at index 2 shifts every later tab down one index.
             tcMain.Controls.Remove(tcMain.TabPages.Item(2))
@@ -21,7 +19,7 @@ Partial Class frmMainScrn
 
         Try
             If Not Directory.Exists(MyPath) Then
-                dinfo = Directory.CreateDirectory(MyPath)
+                Directory.CreateDirectory(MyPath)
             End If
         Finally
         End Try

@@ -1,10 +1,6 @@
 Partial Friend Class frmMainScrn
     Inherits System.Windows.Forms.Form
 
-#Region "Variables and Constants"
-
-#End Region
-
 #Region "Codeplug Programming"
 
     Private Sub rbIF_Trim_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbIF_Trim.CheckedChanged
